@@ -351,7 +351,7 @@ Partial Public Class windo_bikeXML
         windo_carcols1.ShowDialog()
     End Sub
 
-    Private Sub MVLResourcesWebsiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MVLResourcesWebsiteToolStripMenuItem.Click
+    Private Sub MVLResourcesWebsiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SYVIROResourcesWebsiteToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://modresources.example/blog/welcome/2012-12-23-4")
     End Sub
 

@@ -154,7 +154,7 @@ Partial Public Class windo_carXML
 
     '--------------------MVL RESOURCES--------------------
 
-    Private Sub MVLResourcesWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MVLResourcesWebsiteToolStripMenuItem.Click
+    Private Sub MVLResourcesWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYVIROResourcesWebsiteToolStripMenuItem.Click
 
         Process.Start("http://mvl-resources.example/blog/welcome/2012-12-23-4") 'opens the resources website in default browser
 

@@ -2,20 +2,6 @@ Partial Public Class windo_carcols1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Holds boxed CheckState values rather than Booleans, so the Indeterminate state survives the
-    ''' copy. Assigning an element back to CheckBox.CheckState converts it from Object implicitly,
-    ''' which compiles only with Option Strict Off.
-    ''' </summary>
-    Private DisplayedColEnable As Object()
-    ''' <summary>
-    ''' Holds boxed SelectedIndex integers from the source editor. A value of -1 means the source
-    ''' combo had no selection, and assigning -1 back clears the selection here. Any other value
-    ''' must be below this form's item count, or the assignment throws ArgumentOutOfRangeException.
-    ''' </summary>
-    Private DisplayedColType As Object()
-
-
-    ''' <summary>
     ''' Resets the chart controls, then mirrors all sixteen slots of the car or bike editor into
     ''' this window. The order matters. The control defaults and the vc_colours click run first, and
     ''' the slot copy runs after them. Whatever the click handler writes to the Ecarcol,
