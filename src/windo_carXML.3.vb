@@ -290,6 +290,21 @@ Partial Public Class windo_carXML
         windo_7zBuilder.Show()
     End Sub
 
+    Private Sub SaveAs7zToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAs7zToolStripMenuItem.Click
+        ' The preview is brought up to date first, because the ticked box puts it into the archive.
+        updateBTN.PerformClick()
+        windo_7zBuilder.cb_usexmldata.Checked = True
+        windo_7zBuilder.ShowDialog()
+    End Sub
+
+    Private Sub XMLbuilderMainToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XMLbuilderMainToolStripMenuItem.Click
+        windo_XMLbuilder.Show()
+    End Sub
+
+    Private Sub XMLBikweToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XMLBikweToolStripMenuItem.Click
+        windo_bikeXML.Show()
+    End Sub
+
     Private Sub CarcolChartsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CarcolChartsToolStripMenuItem.Click
         ' The chart window is widened to 981 pixels and GroupBox4 enabled only on this path. The
         ' carcol chart button opens windo_carcols1 instead.

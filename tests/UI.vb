@@ -6,6 +6,8 @@ Friend Module UI
     Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Answers As New Queue(Of Action(Of Form))
     Private UnexpectedDialog As String
+    ''' <summary>What the last answered dialog said.</summary>
+    Public LastSaid As String
     Private WaitedTicks As Integer
 
     Sub New()
@@ -29,6 +31,7 @@ Friend Module UI
         Dim Done As New Threading.ManualResetEventSlim()
         Work.Add(Sub()
                      Answers.Clear()
+                     LastSaid = Nothing
                      UnexpectedDialog = Nothing
                      Try
                          body()
@@ -72,7 +75,8 @@ Friend Module UI
 
     ''' <summary>A text written by the messages the dialog shows, for the test to read.</summary>
     Function Said(dialog As Form) As String
-        Return dialog.Text & " " & String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))
+        Dim Message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return dialog.Text & " " & If(Message Is Nothing, "", CStr(Message.GetValue(dialog))) & " " & String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))
     End Function
 
     Private Sub AnswerDialog(sender As Object, e As EventArgs)
@@ -80,6 +84,7 @@ Friend Module UI
         If Dialog Is Nothing Then WaitedTicks = 0 : Return
         If Answers.Count > 0 Then
             WaitedTicks = 0
+            LastSaid = Said(Dialog)
             Answers.Dequeue()(Dialog)
         Else
             WaitedTicks += 1
