@@ -22,7 +22,7 @@ Public Class windo_audiosamples
         windo_carXML.Esirensample.Text = txt_esirensample.Text
         windo_carXML.Esirenfreq.Text = txt_esirenfreq.Text
         windo_carXML.Edoorsound.Text = txt_edoorsound.Text
-        windo_carXML.updateBTN.PerformClick()
+        windo_carXML.updateBTN_Click(Nothing, Nothing)
         Me.Close()
     End Sub
 

@@ -541,7 +541,7 @@ Partial Public Class windo_carcols1
     Private Sub windo_carcolcharts_Close(sender As Object, e As EventArgs) Handles Me.FormClosing
         'If program close then
         If windo_XMLbuilder.VehicleTypeVariable = 0 Then
-            windo_carXML.updateBTN.PerformClick()
+            windo_carXML.updateBTN_Click(Nothing, Nothing)
         End If
         If windo_XMLbuilder.VehicleTypeVariable = 1 Then
             windo_bikeXML.XMLPrintOutFunction()

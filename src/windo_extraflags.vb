@@ -37,7 +37,9 @@ Public Class windo_extraflags
         End If
         If windo_XMLbuilder.VehicleTypeVariable = 0 Then
             windo_carXML.Eextraflag.Text = extraflags_txtbx.Text
-            windo_carXML.updateBTN.PerformClick()
+            ' The handler is called, not the button clicked: while a dialog is open the main window
+            ' is disabled, and PerformClick does nothing on a disabled button.
+            windo_carXML.updateBTN_Click(Nothing, Nothing)
         End If
     End Sub
 
@@ -225,8 +227,9 @@ Public Class windo_extraflags
         tempflagarray(5) = eflag5
         tempflagarray(6) = eflag6
         For x = 1 To 6
-            ' Hex gives one uppercase character for 0 to 15, for example 12 becomes "C".
-            tempflagarray(x) = Hex(tempflagarray(x))
+            ' Hex gives one character for 0 to 15, lowered as the boxes and the editors' filters
+            ' read it, for example 12 becomes "c".
+            tempflagarray(x) = LCase(Hex(tempflagarray(x)))
         Next
 
         ' Highest digit first. Taxi (eflag5 = 2) plus Towing Vehicle (eflag6 = 4) gives "420000".
@@ -366,7 +369,7 @@ Public Class windo_extraflags
         End If
         If windo_XMLbuilder.VehicleTypeVariable = 0 Then
             windo_carXML.Eextraflag.Text = extraflags_txtbx.Text
-            windo_carXML.updateBTN.PerformClick()
+            windo_carXML.updateBTN_Click(Nothing, Nothing)
         End If
     End Sub
 

@@ -14,8 +14,7 @@ Public Class windo_handlingflags
     Dim hflag6 As String = 0
     Dim hflag7 As String = 0
     ''' <summary>
-    ''' These are the only characters kept in the text box. Uppercase letters are removed, not
-    ''' converted.
+    ''' These are the only characters kept in the text box. Uppercase letters are lowered first.
     ''' </summary>
     Dim EExtraFlagLimiter As String = "abcdef1234567890"
 
@@ -530,13 +529,13 @@ Public Class windo_handlingflags
 
     Private Sub txt_handflagenter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_handflagenter.TextChanged
         Dim charfound As String
-        Dim origs As String = txt_handflagenter.Text
+        Dim origs As String = txt_handflagenter.Text.ToLower
         Dim cursorPosition As Integer = txt_handflagenter.SelectionStart
         Dim charcount As Integer
         ' Every character outside the allowed set is removed wherever it occurs. The cursor moves
         ' back one place if anything was removed.
         For i As Integer = 0 To txt_handflagenter.Text.Length - 1
-            charfound = txt_handflagenter.Text.Substring(i, 1)
+            charfound = txt_handflagenter.Text.Substring(i, 1).ToLower
             If Not EExtraFlagLimiter.Contains(charfound) Then
                 origs = origs.Replace(charfound, String.Empty)
                 charcount = 1
@@ -554,12 +553,12 @@ Public Class windo_handlingflags
         If windo_XMLbuilder.VehicleTypeVariable = 1 Then
             windo_bikeXML.Ehandlingflag.Text = txt_handflagenter.Text
             ' The bike editor rebuilds its output through XMLPrintOutFunction. The car editor does
-            ' it by clicking updateBTN.
+            ' it through updateBTN's Click handler.
             windo_bikeXML.XMLPrintOutFunction()
         End If
         If windo_XMLbuilder.VehicleTypeVariable = 0 Then
             windo_carXML.Ehandlingflag.Text = txt_handflagenter.Text
-            windo_carXML.updateBTN.PerformClick()
+            windo_carXML.updateBTN_Click(Nothing, Nothing)
         End If
     End Sub
 End Class

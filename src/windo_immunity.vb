@@ -17,8 +17,8 @@ Public Class windo_immunity
     Sub ImmuneClose(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         ' A typed number only reaches the boxes here or on Update.
         Convert_Num_To_Boxes()
-        ' The value is kept on the car editor for both vehicle types, because Load reads it back
-        ' from there.
+        ' The value is kept on the car editor for both vehicle types; the bike editor keeps its
+        ' own copy through its Eimmunity field.
         windo_carXML.Eimmuneinput = windo_immun_calc_txtbx.Text
 
 
@@ -30,7 +30,7 @@ Public Class windo_immunity
 
         If windo_XMLbuilder.VehicleTypeVariable = 0 Then
             windo_carXML.Eimmunity.Text = windo_immun_calc_txtbx.Text
-            windo_carXML.updateBTN.PerformClick()
+            windo_carXML.updateBTN_Click(Nothing, Nothing)
         End If
     End Sub
 
@@ -40,6 +40,7 @@ Public Class windo_immunity
     Public Sub windo_immunity_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'loads windo_immun_calc_txtbx on form load
         windo_immun_calc_txtbx.Text = windo_carXML.Eimmuneinput
+        If windo_XMLbuilder.VehicleTypeVariable = 1 Then windo_immun_calc_txtbx.Text = windo_bikeXML.Eimmuneinput
 
         ' An empty stored value skips the editor lookup, but the final conversion still runs.
         If windo_immun_calc_txtbx.Text = "" Then
@@ -276,7 +277,7 @@ Public Class windo_immunity
         If windo_XMLbuilder.VehicleTypeVariable = 0 Then
             windo_carXML.Eimmunity.Text = windo_immun_calc_txtbx.Text
 
-            windo_carXML.updateBTN.PerformClick()
+            windo_carXML.updateBTN_Click(Nothing, Nothing)
         End If
 
     End Sub

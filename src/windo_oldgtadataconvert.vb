@@ -103,7 +103,7 @@ Public Class windo_oldgtadataconvert
 
                     ' After the fields are filled, the main editor's update button is clicked so
                     ' it runs on the new values.
-                    windo_carXML.updateBTN.PerformClick()
+                    windo_carXML.updateBTN_Click(Nothing, Nothing)
                 End If
             Else
                 MsgBox("The entered Default Line is not a valid GTA III Default Line" & ChrW(13) & ChrW(10) & _
@@ -190,7 +190,7 @@ Public Class windo_oldgtadataconvert
                         windo_carXML.combo_classtype.SelectedIndex = 0
                     End If
 
-                    windo_carXML.updateBTN.PerformClick()
+                    windo_carXML.updateBTN_Click(Nothing, Nothing)
                 End If
             Else
                 MsgBox("The entered Default Line is not a valid Vice City Default Line" & ChrW(13) & ChrW(10) & _
@@ -265,7 +265,7 @@ Public Class windo_oldgtadataconvert
                 windo_carXML.Ehandlingflag.Text = spc(29)
                 windo_carXML.Efrontlight.Text = spc(30)
                 windo_carXML.Erearlight.Text = spc(31)
-                windo_carXML.updateBTN.PerformClick()
+                windo_carXML.updateBTN_Click(Nothing, Nothing)
             Else
                 MsgBox("The entered Handling Line is not a valid III Handling Line" & ChrW(13) & ChrW(10) & _
                        "and cannot be converted, please review what you entered.")
@@ -339,7 +339,7 @@ Public Class windo_oldgtadataconvert
                             Ecarcol(wph).Text = CStr(carray(wph))
                         End If
                     Next
-                    windo_carXML.updateBTN.PerformClick()
+                    windo_carXML.updateBTN_Click(Nothing, Nothing)
                 End If
             End If
         End If
@@ -371,7 +371,7 @@ Public Class windo_oldgtadataconvert
                             Ecarcol(wph).Text = carray(wph)
                         End If
                     Next
-                    windo_carXML.updateBTN.PerformClick()
+                    windo_carXML.updateBTN_Click(Nothing, Nothing)
                 End If
             End If
         End If

@@ -702,7 +702,7 @@ Public Class windo_sampleXMLs
         End If
         srdr.Close()
         ' Runs last so the editor refreshes only after every field above has been filled.
-        windo_carXML.updateBTN.PerformClick()
+        windo_carXML.updateBTN_Click(Nothing, Nothing)
     End Sub
 
 

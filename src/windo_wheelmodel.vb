@@ -181,7 +181,7 @@ Public Class windo_wheelmodel
     ''' </summary>
     Sub CloseWindoWheelmodel() Handles Me.FormClosing
         windo_carXML.Ewheelmodel.Text = windo_wheelmodelid
-        windo_carXML.updateBTN.PerformClick()
+        windo_carXML.updateBTN_Click(Nothing, Nothing)
     End Sub
 
 

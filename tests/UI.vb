@@ -6,13 +6,18 @@ Friend Module UI
     Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Answers As New Queue(Of Action(Of Form))
     Private UnexpectedDialog As String
+    Private AnswerFailure As Exception
     ''' <summary>What the last answered dialog said.</summary>
     Public LastSaid As String
     Private WaitedTicks As Integer
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private Poster As Control
 
     Sub New()
         Dim Worker As New Threading.Thread(
             Sub()
+                Poster = New Control()
+                Dim PosterHandle = Poster.Handle ' creates the window that answers are posted to
                 Dim Watch As New Timer With {.Interval = 100}
                 AddHandler Watch.Tick, AddressOf AnswerDialog
                 Watch.Start()
@@ -32,6 +37,7 @@ Friend Module UI
         Work.Add(Sub()
                      Answers.Clear()
                      LastSaid = Nothing
+                     AnswerFailure = Nothing
                      UnexpectedDialog = Nothing
                      Try
                          body()
@@ -41,7 +47,8 @@ Friend Module UI
                      End Try
                      Done.Set()
                  End Sub)
-        If Not Done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI thread did not finish.")
+        If Not Done.Wait(TimeSpan.FromSeconds(20)) Then Throw New TimeoutException("The UI thread did not finish.")
+        If Failure Is Nothing Then Failure = AnswerFailure
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
         If UnexpectedDialog IsNot Nothing Then Throw New Exception("Unexpected dialog: " & UnexpectedDialog)
     End Sub
@@ -79,18 +86,38 @@ Friend Module UI
         Return dialog.Text & " " & If(Message Is Nothing, "", CStr(Message.GetValue(dialog))) & " " & String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))
     End Function
 
+    ''' <summary>
+    ''' Answers the newest modal dialog not yet answered. The answer is posted to the thread's
+    ''' message loop, so that a dialog it opens in turn is answered too.
+    ''' </summary>
     Private Sub AnswerDialog(sender As Object, e As EventArgs)
-        Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        Answered.RemoveWhere(Function(f) Not f.Visible)
+        Dim Dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f))
         If Dialog Is Nothing Then WaitedTicks = 0 : Return
         If Answers.Count > 0 Then
             WaitedTicks = 0
+            Answered.Add(Dialog)
             LastSaid = Said(Dialog)
-            Answers.Dequeue()(Dialog)
+            Dim Reply = Answers.Dequeue()
+            Poster.BeginInvoke(New Action(
+                Sub()
+                    Try
+                        Reply(Dialog)
+                    Catch ex As Exception
+                        If AnswerFailure Is Nothing Then AnswerFailure = ex
+                        Try
+                            Dialog.DialogResult = DialogResult.Cancel
+                        Catch
+                        End Try
+                    End Try
+                    Answered.Remove(Dialog)
+                End Sub))
         Else
             WaitedTicks += 1
             If WaitedTicks > 30 Then
-                UnexpectedDialog = Said(Dialog)
-                Dialog.Close()
+                UnexpectedDialog &= Said(Dialog) & vbLf
+                Answered.Add(Dialog)
+                Dialog.DialogResult = DialogResult.Cancel
             End If
         End If
     End Sub
