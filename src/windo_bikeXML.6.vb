@@ -66,7 +66,7 @@ Partial Public Class windo_bikeXML
 				Dim FindwheelScale As String = "(<wheelscale>)(.*)(</wheelscale>)"
 
 
-				Dim FindwheelScaleToImmunity As String = "(</wheelscale>)(.*)(<immunity>)"
+				Dim FindwheelScaleToImmunity As String = "(</wheelrotangle>)(.*)(<immunity>)"
 
 
 				Dim FindwheelCorrec As String = "(<wheelcorrection>)(.*)(</wheelcorrection>)"
@@ -99,9 +99,9 @@ Partial Public Class windo_bikeXML
 				For Each match As Match In FindAnimsMatches
 					' The list order must match the item order of combo_anims, because the
 					' position found becomes SelectedIndex.
-					Dim AnimTypez As String() = {"null", "van", "coach"}
+					Dim AnimTypez As String() = {"angel", "faggio", "pcj600", "sanchez"}
 					Dim Cntr As Integer = 0
-					For I As Integer = 0 To 2
+					For I As Integer = 0 To 3
 						If match.Groups(2).Value = AnimTypez(I) Then
 							combo_anims.SelectedIndex = I
 							Cntr = 1
@@ -142,7 +142,7 @@ Partial Public Class windo_bikeXML
 					Ewheelscale.Text = match.Groups(2).Value
 				Next
 				' This works the same way as the comprules check: an empty gap between
-				' </wheelscale> and <immunity> means there is no <wheelcorrection>, so the option
+				' </wheelrotangle> and <immunity> means there is no <wheelcorrection>, so the option
 				' is cleared.
 				For Each match As Match In FindWhlScaleMatches
 					If match.Groups(2).Value = "" Then
@@ -186,9 +186,9 @@ Partial Public Class windo_bikeXML
 				For Each match As Match In FindClassMatches
 					' The position in this list is used as the combo index, so it must follow the
 					' item order of combo_classtype. Unknown classes fall back to index 0.
-					Dim FindTheClass As String() = {"ignore", "normal", "poorfamily", "richfamily", "executive", "worker", "big", "taxi"}
+					Dim FindTheClass As String() = {"ignore", "motorbike", "moped"}
 					Dim Cntr As Integer = 0
-					For I As Integer = 0 To 7
+					For I As Integer = 0 To 2
 						If match.Groups(2).Value = FindTheClass(I) Then
 							combo_classtype.SelectedIndex = I
 							Cntr = 1

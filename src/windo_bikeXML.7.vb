@@ -51,7 +51,7 @@ Partial Public Class windo_bikeXML
                 Dim regexextraflags As String = "(<extraflags>)(.*)(</extraflags>)"
                 Dim regexwheelmodel As String = "(<wheelmodel>)(.*)(</wheelmodel>)"
                 Dim regexwheelscale As String = "(<wheelscale>)(.*)(</wheelscale>)"
-                Dim regexwheelscale2 As String = "(</wheelscale>)(.*)(<immunity>)"
+                Dim regexwheelscale2 As String = "(</wheelrotangle>)(.*)(<immunity>)"
                 Dim regexwheelcorrection As String = "(<wheelcorrection>)(.*)(</wheelcorrection>)"
                 Dim regexwheelrotangle As String = "(<wheelrotangle>)(.*)(</wheelrotangle>)"
                 Dim regeximmunity As String = "(<immunity>)(.*)(</immunity>)"
@@ -80,11 +80,11 @@ Partial Public Class windo_bikeXML
 
                 For Each matchh As Match In matchesanims  'animgroup
                     ' List order must match the items in combo_anims, because the matching
-                    ' position becomes SelectedIndex. The loop bound 2 must stay equal to the list
+                    ' position becomes SelectedIndex. The loop bound 3 must stay equal to the list
                     ' length minus one. A value not in the list falls back to index 0.
-                    Dim mylist As String() = {"null", "van", "coach"}
+                    Dim mylist As String() = {"angel", "faggio", "pcj600", "sanchez"}
                     Dim matchyes As Integer = 0
-                    For i As Integer = 0 To 2
+                    For i As Integer = 0 To 3
                         If matchh.Groups(2).Value = mylist(i) Then
                             combo_anims.SelectedIndex = i
                             matchyes = 1
@@ -126,7 +126,7 @@ Partial Public Class windo_bikeXML
                 Next
 
                 For Each matchh As Match In matcheswheelscale2  'wheelscale2
-                    ' An empty gap between </wheelscale> and <immunity> means <wheelcorrection> is
+                    ' An empty gap between </wheelrotangle> and <immunity> means <wheelcorrection> is
                     ' absent, so the option is switched off and its text cleared. The next loop
                     ' handles the present case.
                     If matchh.Groups(2).Value = "" Then
@@ -161,11 +161,11 @@ Partial Public Class windo_bikeXML
                 Dim matchesaigang As MatchCollection = Regex.Matches(blankL, regexaidata5)
 
                 For Each matchh As Match In matchesaiclass 'AIclass
-                    ' List order must match the items in combo_classtype. The eight entries go
-                    ' with the loop bound 7. An unknown class falls back to index 0.
-                    Dim mylist As String() = {"ignore", "normal", "poorfamily", "richfamily", "executive", "worker", "big", "taxi"}
+                    ' List order must match the items in combo_classtype. The three entries go
+                    ' with the loop bound 2. An unknown class falls back to index 0.
+                    Dim mylist As String() = {"ignore", "motorbike", "moped"}
                     Dim matchyes As Integer = 0
-                    For i As Integer = 0 To 7
+                    For i As Integer = 0 To 2
                         If matchh.Groups(2).Value = mylist(i) Then
                             combo_classtype.SelectedIndex = i
                             matchyes = 1
