@@ -25,8 +25,8 @@ Public Class windo_sampleXMLs
             filename = item.Text
         Next
         ' The relative path resolves against the current working directory, not the program's
-        ' folder. The file name must match the first-column text that Load built by stripping the
-        ' same "XmlSamples\" prefix.
+        ' folder. The file name must match the first-column text that Load built from the file's
+        ' name.
         Dim srdr As New StreamReader("XmlSamples\" & filename)
         Dim dataStr As String
         dataStr = srdr.ReadToEnd()
@@ -725,7 +725,7 @@ Public Class windo_sampleXMLs
         Dim sampleFiles As String()
         ' Every file in the folder is listed, whatever its extension. The relative path resolves
         ' against the current working directory.
-        sampleFiles = Directory.GetFiles("XmlSamples\")
+        sampleFiles = Directory.GetFiles("XmlSamples")
         Dim total As Integer = sampleFiles.Length
 
         Dim XmlFnames As String = ""
@@ -739,9 +739,9 @@ Public Class windo_sampleXMLs
         Dim mystring As String
         mystring = ""
         For index As Integer = 0 To total - 1
-            ' GetFiles returns paths starting with the folder string passed in, so removing it
-            ' leaves the bare file name. The import rebuilds the path from this name.
-            filenames(0) = sampleFiles(index).Replace("XmlSamples\", "")
+            ' GetFiles returns paths starting with the folder, so only the bare file name is kept.
+            ' The import rebuilds the path from this name.
+            filenames(0) = Path.GetFileName(sampleFiles(index))
             Dim srdr As New StreamReader(sampleFiles(index))
             Dim dataStr As String
             dataStr = srdr.ReadToEnd()

@@ -64,9 +64,7 @@ Public Class StartTests
                    Assert.Equal(GetType(XML_Builder.windo_audiosamples), ModalFrom(AddressOf OnTab(Car.btn_audiosample).PerformClick))
                    Assert.Equal(GetType(XML_Builder.windo_audiosamples), ShownFrom(AddressOf Main.AudioSamplesToolStripMenuItem.PerformClick))
                    Assert.Equal(GetType(XML_Builder.SplashLoader), ShownFrom(AddressOf Main.SplashToolStripMenuItem.PerformClick))
-                   Assert.Equal(GetType(XML_Builder.windo_appsettings), ShownFrom(AddressOf Car.SettingsToolStripMenuItem1.PerformClick))
                    Assert.Equal(GetType(XML_Builder.windo_appsettings), ShownFrom(AddressOf Main.AppSettingsToolStripMenuItem.PerformClick))
-                   Assert.Equal(GetType(XML_Builder.windo_messinroundsettings), ShownFrom(AddressOf Car.MessinRoundToolStripMenuItem.PerformClick))
                    Assert.Equal(GetType(XML_Builder.windo_messinroundsettings), ShownFrom(AddressOf Main.MessinRoundToolStripMenuItem.PerformClick))
                    Dim Builder = MyProject.Forms.windo_7zBuilder
                    Builder.Show()

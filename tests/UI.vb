@@ -72,6 +72,23 @@ Friend Module UI
                End Sub)
     End Sub
 
+    ''' <summary>Answers a colour dialog by picking this colour in it and clicking OK.</summary>
+    Sub AnswerColour(picker As ColorDialog, chosen As Color)
+        Answer(Sub(dialog)
+                   Dim Swatch = GetType(ColorDialog).GetField("selectedColorPanel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   CType(Swatch.GetValue(picker), Panel).BackColor = chosen
+                   ClickButton(dialog, "OK")
+               End Sub)
+    End Sub
+
+    ''' <summary>Types the text into the box a key at a time, as a user does.</summary>
+    Sub TypeInto(box As TextBox, typed As String)
+        For Each Key In typed
+            box.SelectionStart = box.TextLength
+            box.SelectedText = Key
+        Next
+    End Sub
+
     Sub ClickButton(owner As Control, buttonText As String)
         AllControls(owner).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = buttonText).PerformClick()
     End Sub
