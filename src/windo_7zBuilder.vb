@@ -78,7 +78,7 @@ Public Class windo_7zBuilder
             If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
                 Dim FullLocal As String = ""
-                Dim NewDif() = SaveFileDialog1.FileName.Split("\")
+                Dim NewDif() = SaveFileDialog1.FileName.Split("\"c, "/"c)
                 SaveFileDialog1.FileName = NewDif(NewDif.Length - 1)
                 FullLocal = NewDif(NewDif.Length - 1)
                 For i3 = 0 To NewDif.Length - 2 Step 1
