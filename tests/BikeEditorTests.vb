@@ -158,6 +158,64 @@ Public Class BikeEditorTests
                        Sub(immunity) immunity.cb_Imune_2.Checked = True)
                    Assert.Equal("2", Bike.Eimmunity.Text)
                    Assert.Contains("<immunity>2</immunity>", Bike.xml_outputTXT.Text)
+                   Bike.Eimmunity.Text = "66"
+                   FlagWindowTests.UseWindow(Of XML_Builder.windo_immunity)(Bike.btn_immuncalc,
+                       Sub(immunity) Assert.True(immunity.cb_Imune_7.Checked AndAlso immunity.cb_Imune_2.Checked))
+                   Assert.Equal("66", Bike.Eimmunity.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub BikeColoursTabWritesSlotsAndShowsTheirSwatches()
+        UI.Run(Sub()
+                   NewBike()
+                   StartTests.OnTab(Bike.btn_carcol_text0colour1toggle).PerformClick()
+                   Assert.True(Bike.Ecarcol1.Visible)
+                   Bike.combo_coltyp1.SelectedIndex = 0
+                   Bike.Ecarcol1.Text = "2,200"
+                   Bike.cb_carcol1.Checked = True
+                   UI.TypeInto(Bike.Ecarcol2, "4x,5")
+                   Assert.Equal("4,5", Bike.Ecarcol2.Text)
+                   Bike.UpdateToolStripMenuItem.PerformClick()
+                   Assert.Contains("<carcol>2,94</carcol>", Bike.xml_outputTXT.Text)
+                   Dim Palette = XML_Builder.My.Resources.Resources.carcol_vc
+                   Assert.Equal(CarToolTests.PaletteColour(Palette, 94).ToArgb(), Bike.Carcol1Colour_2.BackColor.ToArgb())
+                   Bike.btn_carcol_text0colour0toggle.PerformClick()
+                   Assert.True(Bike.Carcol1Colour_1.Visible)
+                   Assert.False(Bike.Ecarcol1.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub BikeLightsGiveTheirSpecialsBlock()
+        UI.Run(Sub()
+                   NewBike()
+                   Bike.cb_emergnclite4.Checked = True
+                   UI.AnswerColour(Bike.coplight_coldialog, Color.FromArgb(1, 2, 3))
+                   StartTests.OnTab(Bike.btn_coplight1).PerformClick()
+                   Assert.Equal("1,2,3", Bike.EspecialColour1.Text)
+                   Bike.UpdateToolStripMenuItem.PerformClick()
+                   Assert.Contains("<emlightsingle>", Bike.xml_outputTXT.Text)
+                   Assert.Contains("<colour>1,2,3</colour>", Bike.xml_outputTXT.Text)
+                   Bike.cb_emergnclite3.Checked = True
+                   UI.AnswerColour(Bike.coplight_coldialog, Color.FromArgb(4, 5, 6))
+                   Bike.btn_coplight2.PerformClick()
+                   Bike.UpdateToolStripMenuItem.PerformClick()
+                   Assert.Contains("<colourtwo>4,5,6</colourtwo>", Bike.xml_outputTXT.Text)
+                   Bike.cb_emergnclite2.Checked = True
+                   Bike.UpdateToolStripMenuItem.PerformClick()
+                   Assert.Contains("<taxilight>", Bike.xml_outputTXT.Text)
+                   Bike.cb_emergnclite1.Checked = True
+                   Bike.UpdateToolStripMenuItem.PerformClick()
+                   Assert.DoesNotContain("<specials>", Bike.xml_outputTXT.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub BikeWebsiteItemHandsTheAddressToTheDesktop()
+        UI.Run(Sub()
+                   StartTests.MainWindow().typeBIKE_btn.PerformClick()
+                   CarToolTests.HandsAddressToTheDesktop(Bike.SYVIROResourcesWebsiteToolStripMenuItem)
                End Sub)
     End Sub
 End Class
