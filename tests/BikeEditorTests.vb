@@ -158,6 +158,8 @@ Public Class BikeEditorTests
                        Sub(immunity) immunity.cb_Imune_2.Checked = True)
                    Assert.Equal("2", Bike.Eimmunity.Text)
                    Assert.Contains("<immunity>2</immunity>", Bike.xml_outputTXT.Text)
+                   ' The car's own immunity is empty, as after File > New in the car editor.
+                   MyProject.Forms.windo_carXML.Eimmunity.Text = ""
                    Bike.Eimmunity.Text = "66"
                    FlagWindowTests.UseWindow(Of XML_Builder.windo_immunity)(Bike.btn_immuncalc,
                        Sub(immunity) Assert.True(immunity.cb_Imune_7.Checked AndAlso immunity.cb_Imune_2.Checked))
