@@ -55,6 +55,8 @@ Public Class ColourChartTests
                                    selector.ListView1.Items(0).Selected = True
                                    selector.custom_deletecols.PerformClick()
                                    Assert.Equal({"0,0,0,Black", "10,20,30,Navy"}, IO.File.ReadAllLines(File))
+                                   selector.remove_colour_btn.PerformClick()
+                                   Assert.True(selector.vc_colours.Enabled)
                                End Sub)
                        End Sub)
                End Sub)
