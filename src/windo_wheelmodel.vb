@@ -177,7 +177,7 @@ Public Class windo_wheelmodel
 
     ''' <summary>
     ''' This runs however the window is closed, so the editor update runs even when no choice was
-    ''' made. The id is written again before the click so the update sees it.
+    ''' made. The id is written again before the update so the update sees it.
     ''' </summary>
     Sub CloseWindoWheelmodel() Handles Me.FormClosing
         windo_carXML.Ewheelmodel.Text = windo_wheelmodelid
