@@ -427,8 +427,8 @@ Public Class windo_carcolcharts
                         CarcolChatext2 = creepcol(1)
                         creepcol(1) = "0"
                     End If
-                    ' The clamped text is written back, so Carcol_Updater stores the corrected
-                    ' value.
+                    ' The clamped text is written back, and Carcol_Updater stores it once the
+                    ' message below is shown.
                     txt_carcolstext.Text = creepcol(0) & "," & creepcol(1)
                     Dim bosBOBOS = lines(creepcol(0)).Split(",")
                     Dim bosBOBOS2 = lines(creepcol(1)).Split(",")
@@ -566,6 +566,7 @@ Public Class windo_carcolcharts
         End If
         If msgdialog <> "The Following Errors Occured:" Then
             MsgBox(msgdialog)
+            Carcol_Updater()
         End If
         CarcolChageCol1 = 0
         CarcolChageCol2 = 0
