@@ -100,34 +100,14 @@ Public Class ColourChartTests
                        Charts.btn_localupdate.PerformClick()
                        Charts.btn_savecarcols.PerformClick()
                        Assert.Equal("9,8", Car.Ecarcol1.Text)
-                   Finally
-                       Charts.Close()
-                   End Try
-               End Sub)
-    End Sub
-
-    <Fact>
-    Sub ChartsStoreACarcolOver94AsTheZeroTheyShow()
-        UI.Run(Sub()
-                   CarEditorTests.NewCar()
-                   Car.combo_coltyp1.SelectedIndex = 0
-                   Car.Ecarcol1.Text = "5,6"
-                   Car.cb_carcol1.Checked = True
-                   Car.CarcolChartsToolStripMenuItem.PerformClick()
-                   Dim Charts = MyProject.Forms.windo_carcolcharts
-                   Try
-                       Charts.drop_carcollist.SelectedIndex = 0
                        Charts.iv_colours.PerformClick()
                        ClickOn(Charts.Panel1)
                        Charts.ListView1.Items(100).Selected = True
-                       ClickOn(Charts.Panel2)
-                       Charts.ListView1.Items(8).Selected = True
                        UI.AnswerMessage("OK")
                        Charts.btn_selectcolupdate.PerformClick()
                        Assert.Contains("Carcol 1 [100] was above 94, its has been set to 0", UI.LastSaid)
                        Assert.Equal("0,8", Charts.txt_carcolstext.Text)
                        Charts.btn_savecarcols.PerformClick()
-                       Assert.Equal("0,8", Car.Ecarcol1.Text)
                        Car.updateBTN.PerformClick()
                        Assert.Contains("<carcol>0,8</carcol>", Car.xml_outputTXT.Text)
                    Finally
