@@ -107,12 +107,12 @@ Public Class windo_7zBuilder
                 Next
                 ' CD /D also changes drive, so the relative archive name lands in the chosen
                 ' folder. The batch deletes itself last.
-                Dim ChangeDir As String = "CD /D """ + WholeDirectory + """" + vbNewLine + """" + ProgramHome + "\7zr.exe" + """" + " a " + """" + FullLocal + """" + " " + ListSection + ExtraBats + vbNewLine + "DEL 7zbuilder.bat"
+                Dim ChangeDir As String = "CD /D """ + WholeDirectory + """" + vbNewLine + "IF EXIST """ + FullLocal + """ DEL """ + FullLocal + """" + vbNewLine + """" + ProgramHome + "\7zr.exe" + """" + " a " + """" + FullLocal + """" + " " + ListSection + ExtraBats + vbNewLine + "DEL 7zbuilder.bat"
                 ' A batch file expands %...% as variables, so each literal % is doubled.
                 ChangeDir = ChangeDir.Replace("%", "%%")
 
                 Dim BatPath As String = WholeDirectory + "7zbuilder.bat"
-                System.IO.File.WriteAllText(BatPath, ChangeDir)
+                System.IO.File.WriteAllText(BatPath, ChangeDir, System.Text.Encoding.GetEncoding(System.Globalization.CultureInfo.CurrentCulture.TextInfo.OEMCodePage))
 
                 ' Process.Start does not wait, so the archive may still be incomplete when this
                 ' method returns.
