@@ -143,7 +143,9 @@ Partial Public Class windo_bikeXML
                     ' With fewer than two parts, all four previews show "X".
                     If Bot1_str.Length >= 2 Then
                         For i2 As Integer = 0 To 1
-                            ' A blank part between commas, as in ",12", counts as code 0.
+                            ' A blank part between commas, as in ",12" or " ,12", counts as code 0.
+                            ' Spaces inside a number are dropped, so "1 2" reads as 12.
+                            If Not IsNumeric(Bot1_str(i2)) Then Bot1_str(i2) = Bot1_str(i2).Replace(" ", "")
                             If Bot1_str(i2) = vbNullString Then
                                 Bot1_str(i2) = "0"
 
@@ -184,6 +186,7 @@ Partial Public Class windo_bikeXML
                     ' parts, all four previews show "X".
                     If Bot4_str.Length >= 4 Then
                         For i2 As Integer = 0 To 3
+                            If Not IsNumeric(Bot4_str(i2)) Then Bot4_str(i2) = Bot4_str(i2).Replace(" ", "")
                             If Bot4_str(i2) = vbNullString Then
                                 Bot4_str(i2) = "0"
 
@@ -225,6 +228,7 @@ Partial Public Class windo_bikeXML
                     ' preview. For example, "255,0,0,0,0,255" gives red and then blue.
                     If RGB2_str.Length >= 6 Then
                         For i2 As Integer = 0 To 5
+                            If Not IsNumeric(RGB2_str(i2)) Then RGB2_str(i2) = RGB2_str(i2).Replace(" ", "")
                             If RGB2_str(i2) = vbNullString Then
                                 RGB2_str(i2) = "0"
 
@@ -255,6 +259,7 @@ Partial Public Class windo_bikeXML
                     ' Any parts after the twelfth are dropped when the box is rewritten.
                     If RGB4_str.Length >= 12 Then
                         For i2 As Integer = 0 To 11
+                            If Not IsNumeric(RGB4_str(i2)) Then RGB4_str(i2) = RGB4_str(i2).Replace(" ", "")
                             If RGB4_str(i2) = vbNullString Then
                                 RGB4_str(i2) = "0"
 
