@@ -25,7 +25,7 @@ Partial Public Class windo_bikeXML
 			If result = Windows.Forms.DialogResult.No Then
 				Return
 			End If
-			Dim FILE_NAME__OPENED As StreamReader = New StreamReader(OpenFileDialogBike.OpenFile())
+			Using FILE_NAME__OPENED As StreamReader = New StreamReader(OpenFileDialogBike.OpenFile())
 			If FILE_NAME__OPENED IsNot Nothing Then
 				Dim FileData As String = FILE_NAME__OPENED.ReadToEnd()
 				' Every search except the name runs on this copy. Tabs, CRLF pairs and spaces are
@@ -744,6 +744,7 @@ Partial Public Class windo_bikeXML
 
 				XMLPrintOutFunction()
 			End If
+			End Using
 		End If
 
 
