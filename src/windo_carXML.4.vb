@@ -70,7 +70,7 @@ Partial Public Class windo_carXML
         xml_outputTXT.Text += "<vehicle>" & vbNewLine
         xml_outputTXT.Text += vbTab & "<basic>" & vbNewLine
         xml_outputTXT.Text += vbTab & vbTab & "<type>car</type>" & vbNewLine
-        xml_outputTXT.Text += vbTab & vbTab & "<name>" & Evehiclename.Text & "</name>" & vbNewLine
+        xml_outputTXT.Text += vbTab & vbTab & "<name>" & Evehiclename.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") & "</name>" & vbNewLine
         ' The anims value is lowercased first and then loses its " (regular)" suffix, so "Standard
         ' (Regular)" becomes "standard".
         xml_outputTXT.Text += vbTab & vbTab & "<anims>" & combo_anims.Text.ToLower.Replace(" (regular)", "") & "</anims>" & vbNewLine
