@@ -26,7 +26,7 @@ Partial Public Class windo_carXML
             Else
                 ' The stream comes from the file picked in the dialog and is closed on both exit
                 ' paths below.
-                Dim XMLReader = New StreamReader(OpenFileDialogCar.OpenFile)
+                Using XMLReader = New StreamReader(OpenFileDialogCar.OpenFile)
                 'carry on loading if they said yes to overwrite
 
                 If XMLReader IsNot Nothing Then
@@ -302,7 +302,7 @@ Partial Public Class windo_carXML
                         ' Empty values are skipped so an empty tag does not take a row. Unfilled
                         ' slots hold Nothing, which VB compares equal to "", so they are skipped
                         ' too.
-                        If mcList(mcIndex) <> "" Then
+                        If mcList(mcIndex) <> "" AndAlso countColors < 16 Then
                             countColors = countColors + 1
                             Carcol(countColors) = mcList(mcIndex)
                             Carcoltyp(countColors) = "Carcol"
@@ -327,7 +327,7 @@ Partial Public Class windo_carXML
                     mcIndex = 0
                     'get new index to set ColorType
                     For mcIndex = 0 To 15
-                        If mccol4v(mcIndex) <> "" Then
+                        If mccol4v(mcIndex) <> "" AndAlso countColors < 16 Then
                             countColors = countColors + 1
                             Carcol(countColors) = mccol4v(mcIndex)
                             Carcoltyp(countColors) = "Carcol4"
@@ -352,7 +352,7 @@ Partial Public Class windo_carXML
                     mcIndex = 0
                     'get new index to set ColorType
                     For mcIndex = 0 To 15
-                        If mcrgbv(mcIndex) <> "" Then
+                        If mcrgbv(mcIndex) <> "" AndAlso countColors < 16 Then
                             countColors = countColors + 1
                             Carcol(countColors) = mcrgbv(mcIndex)
                             Carcoltyp(countColors) = "RGBcol"
@@ -376,7 +376,7 @@ Partial Public Class windo_carXML
                     mcIndex = 0
                     'get new index to set ColorType
                     For mcIndex = 0 To 15
-                        If mccol4rgbv(mcIndex) <> "" Then
+                        If mccol4rgbv(mcIndex) <> "" AndAlso countColors < 16 Then
                             countColors = countColors + 1
                             Carcol(countColors) = mccol4rgbv(mcIndex)
                             Carcoltyp(countColors) = "RGBcol4"
@@ -776,6 +776,7 @@ Partial Public Class windo_carXML
                     updateBTN.PerformClick()
 
                 End If
+                End Using
 
             End If
 
