@@ -18,7 +18,7 @@ Partial Public Class windo_carXML
         Dim selectionStart As Integer = Eimmunity.SelectionStart
         'Declare variables for this procedure.
         Dim character As String
-        ' offset stays 0 unless a character is removed, and then it is 1. For example, typing a
+        ' offset counts the rejected characters that stood before the cursor. For example, typing a
         ' letter at the end of "12" leaves the cursor at 3, the letter is stripped, and the cursor
         ' goes back to 2. Replace removes every copy of a rejected character at once, not just the
         ' one at position i.
@@ -36,7 +36,7 @@ Partial Public Class windo_carXML
                 'Any characters that are removed from the textbox’s text will move
                 'the cursor back to the left. The variable, offset, maintains the
                 '“new” location of the cursor.
-                offset = 1
+                If i < selectionStart Then offset += 1
             End If
         Next
         'Set the textbox text to only the acceptable characters.
@@ -62,8 +62,8 @@ Partial Public Class windo_carXML
         Dim selectionStart As Integer = Eextraflag.SelectionStart
         'Declare variables for this procedure.
         Dim character As String
-        ' As in Eimmunity_TextChanged, offset is 0 or 1, and the cursor is moved back by at most
-        ' one place.
+        ' As in Eimmunity_TextChanged, offset counts the rejected characters before the cursor,
+        ' and the cursor is moved back by that many places.
         Dim offset As Integer
         'Loop through each character within the string.
         For i As Integer = 0 To Eextraflag.Text.Length - 1
@@ -78,7 +78,7 @@ Partial Public Class windo_carXML
                 'Any characters that are removed from the textbox’s text will move
                 'the cursor back to the left. The variable, offset, maintains the
                 '“new” location of the cursor.
-                offset = 1
+                If i < selectionStart Then offset += 1
             End If
         Next
         'Set the textbox text to only the acceptable characters.
