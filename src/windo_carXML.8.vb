@@ -157,8 +157,10 @@ Partial Public Class windo_carXML
                         If carcolor.Length >= 2 Then ' makes sure there are 2 indexes in there
 
                             For i = 0 To 1 ' to make sure that none of the values exceed 94 ie. only incomplete usable datasets should result in a length less than 2 ie. not enough stuff
-                                ' An empty piece becomes "0". The > test below compares
+                                ' Spaces inside a number are dropped, so "1 2" reads as 12. An empty
+                                ' or blank piece becomes "0". The > test below compares
                                 ' numerically, because a String is compared with an Integer.
+                                If Not IsNumeric(carcolor(i)) Then carcolor(i) = carcolor(i).Replace(" ", "")
                                 If carcolor(i) = Nothing Then
                                     carcolor(i) = 0
                                 ElseIf carcolor(i) > 94 Then
@@ -218,6 +220,7 @@ Partial Public Class windo_carXML
                         If carcolor.Length >= 4 Then ' makes sure there are 4 indexes in there
 
                             For i = 0 To 3 ' to make sure that none of the values exceed 94 ie. only incomplete usable datasets should result in a length less than 2 ie. not enough stuff
+                                If Not IsNumeric(carcolor(i)) Then carcolor(i) = carcolor(i).Replace(" ", "")
                                 If carcolor(i) = Nothing Then
                                     carcolor(i) = 0
                                 ElseIf carcolor(i) > 94 Then
@@ -272,6 +275,7 @@ Partial Public Class windo_carXML
                         If carcolor.Length >= 6 Then ' makes sure there are 6 indexes in there
 
                             For i = 0 To 5 ' to make sure that none of values are larger than 255 ie. only incomplete usable datasets should result in a length less than 2 ie. not enough stuff
+                                If Not IsNumeric(carcolor(i)) Then carcolor(i) = carcolor(i).Replace(" ", "")
                                 If carcolor(i) = Nothing Then
                                     carcolor(i) = 0
                                 ElseIf carcolor(i) > 255 Then
@@ -310,6 +314,7 @@ Partial Public Class windo_carXML
                         If carcolor.Length >= 12 Then ' makes sure there are 12 indexes in there
 
                             For i = 0 To 11 ' to make sure that none of values are larger than 255 ie. only incomplete usable datasets should result in a length less than 2 ie. not enough stuff
+                                If Not IsNumeric(carcolor(i)) Then carcolor(i) = carcolor(i).Replace(" ", "")
                                 If carcolor(i) = Nothing Then
                                     carcolor(i) = 0
                                 ElseIf carcolor(i) > 255 Then
