@@ -65,6 +65,7 @@ Public Class windo_carcolcharts
         Dim sr As New System.IO.StreamReader(path)
         Dim rai As String
         rai = sr.ReadToEnd()
+        sr.Close()
         readdocs = rai
 
         rai = readdocs.Replace("""", "")
@@ -408,14 +409,14 @@ Public Class windo_carcolcharts
                 ' Carcol expects two palette indices, such as "3,7". Any extra fields are ignored
                 ' and dropped when the text is rewritten.
                 Dim creepcol = txt_carcolstext.Text.Split(",")
-                If creepcol.Length >= 2 Then
+                If creepcol.Length >= 2 AndAlso IsCarcolIndex(creepcol(0)) AndAlso IsCarcolIndex(creepcol(1)) Then
                     ' Indices are always looked up in the Vice City chart, whichever chart is
                     ' currently shown.
                     Dim rgbvalue2 As String = My.Resources.carcol_vc
                     Dim readdocs2 = rgbvalue2.Replace("""", "")
                     Dim lines() As String = readdocs2.Split(vbCrLf)
-                    ' Only the upper bound is checked. A negative or non-numeric field throws when
-                    ' compared or used as an index. An index above 94 becomes 0 and is reported:
+                    ' A negative or non-numeric field clears the previews instead. An index above
+                    ' 94 becomes 0 and is reported:
                     ' "3,120" becomes "3,0" with Carcol 2 [120] listed.
                     If creepcol(0) > 94 Then
                         CarcolChageCol1 = 1
@@ -449,7 +450,7 @@ Public Class windo_carcolcharts
                 Dim creepcol = txt_carcolstext.Text.Split(",")
                 ' Carcol4 expects four indices, with the same 94 limit and Vice City lookup as
                 ' Carcol.
-                If creepcol.Length >= 4 Then
+                If creepcol.Length >= 4 AndAlso IsCarcolIndex(creepcol(0)) AndAlso IsCarcolIndex(creepcol(1)) AndAlso IsCarcolIndex(creepcol(2)) AndAlso IsCarcolIndex(creepcol(3)) Then
                     Dim rgbvalue2 As String = My.Resources.carcol_vc
                     Dim readdocs2 = rgbvalue2.Replace("""", "")
                     Dim lines() As String = readdocs2.Split(vbCrLf)
@@ -498,7 +499,8 @@ Public Class windo_carcolcharts
                     For i = 0 To 5
                         ' Each channel is clamped to 0..255: "300,-5,10, 0,0,0" becomes "255,0,10,
                         ' 0,0,0". The space after a comma survives Split and is accepted by the
-                        ' numeric conversion.
+                        ' numeric conversion. A piece that is not a number becomes 0.
+                        If Not IsNumeric(creepcol(i)) Then creepcol(i) = 0
                         If creepcol(i) > 255 Then
                             creepcol(i) = 255
                         ElseIf creepcol(i) < 0 Then
@@ -527,6 +529,7 @@ Public Class windo_carcolcharts
                 ' way.
                 If creepcol.Length >= 12 Then
                     For i = 0 To 11
+                        If Not IsNumeric(creepcol(i)) Then creepcol(i) = 0
                         If creepcol(i) > 255 Then
                             creepcol(i) = 255
                         ElseIf creepcol(i) < 0 Then
@@ -585,6 +588,11 @@ Public Class windo_carcolcharts
         coloursample3.BackColor = Color.Transparent
         coloursample4.BackColor = Color.Transparent
     End Sub
+
+    Private Function IsCarcolIndex(ByVal s As String) As Boolean
+        Dim n As Double
+        Return Double.TryParse(s, n) AndAlso n >= 0
+    End Function
 
 
     ''' <summary>
