@@ -299,8 +299,8 @@ Partial Public Class windo_carcols1
         Dim sINIPath As String = System.Windows.Forms.Application.StartupPath
         Dim filename As String = sINIPath + "\cstmcols.txt"
         Dim readertext As String
-        ' If cstmcols.txt is not in the startup folder, the reader throws before any rows are
-        ' loaded.
+        ' If cstmcols.txt is not in the startup folder, the palette is left empty.
+        If Not System.IO.File.Exists(filename) Then Exit Sub
         Dim sr As System.IO.StreamReader = New System.IO.StreamReader(filename)
         Dim texttoprocess As String
         readertext = sr.ReadToEnd
