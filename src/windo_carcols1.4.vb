@@ -175,10 +175,11 @@ Partial Public Class windo_carcols1
                         If TempStringArray.Length >= 2 Then
                             ' The empty check must stay before the cap, because an empty part
                             ' cannot be converted to a number for the comparison with 94, so it
-                            ' has to become 0 first. Every other part must be numeric text for
-                            ' that comparison.
+                            ' has to become 0 first. Any other part that is not numeric text, or
+                            ' is below 0, is also set to 0 before that comparison.
                             For j = 0 To 1
                                 If TempStringArray(j) = Nothing Then TempStringArray(j) = 0     'when only some of the values are present in the colour variations script
+                                If Not IsNumeric(TempStringArray(j)) OrElse TempStringArray(j) < 0 Then TempStringArray(j) = 0
                                 If TempStringArray(j) > 94 Then TempStringArray(j) = 94     'no values can be more than 94 for this version of the script
                             Next
 
@@ -194,8 +195,8 @@ Partial Public Class windo_carcols1
                             ' The typed number, still text, is converted to an index, so value n
                             ' picks line n of the table counting from 0. Each picked line must
                             ' hold at least three comma-separated numbers from 0 to 255, or
-                            ' FromArgb below throws. Only the top is capped at 94; nothing here
-                            ' raises a value below 0.
+                            ' FromArgb below throws. The top is capped at 94 and values below 0
+                            ' are raised to 0.
                             RGBMultiArrayI = RGBMultiArrayK(TempStringArray(0)).Split(",")      'splits into r,g,b
                             RGBMultiArrayJ = RGBMultiArrayK(TempStringArray(1)).Split(",")
 
@@ -220,6 +221,7 @@ Partial Public Class windo_carcols1
                         If TempStringArray2.Length >= 4 Then
                             For j = 0 To 3
                                 If TempStringArray2(j) = Nothing Then TempStringArray2(j) = 0     'when only some of the values are present in the colour variations script
+                                If Not IsNumeric(TempStringArray2(j)) OrElse TempStringArray2(j) < 0 Then TempStringArray2(j) = 0
                                 If TempStringArray2(j) > 94 Then TempStringArray2(j) = 94     'no values can be more than 94 for this version of the script
                             Next
 
@@ -256,6 +258,7 @@ Partial Public Class windo_carcols1
                         If TempStringArray3.Length >= 6 Then
                             For j = 0 To 5
                                 If TempStringArray3(j) = Nothing Then TempStringArray3(j) = 0     'when only some of the values are present in the colour variations script
+                                If Not IsNumeric(TempStringArray3(j)) OrElse TempStringArray3(j) < 0 Then TempStringArray3(j) = 0
                                 If TempStringArray3(j) > 255 Then TempStringArray3(j) = 255     'value too high so limit back to 255
                             Next
 
@@ -283,6 +286,7 @@ Partial Public Class windo_carcols1
                         If TempStringArray4.Length >= 12 Then
                             For j = 0 To 11
                                 If TempStringArray4(j) = Nothing Then TempStringArray4(j) = 0     'when only some of the values are present in the colour variations script
+                                If Not IsNumeric(TempStringArray4(j)) OrElse TempStringArray4(j) < 0 Then TempStringArray4(j) = 0
                                 If TempStringArray4(j) > 255 Then TempStringArray4(j) = 255     'value too high so limit back to 255
                             Next
 
