@@ -410,8 +410,8 @@ Public Class windo_extraflags
             TestArray(5) = m.Groups(6).Value
         Next
 
-        ' Only lowercase a to f are mapped to 10 to 15. Any other character is kept as text and
-        ' has to convert to a number in the subtractions below.
+        ' Only lowercase a to f are mapped to 10 to 15. Digits 0 to 9 are kept as text and
+        ' convert to numbers in the subtractions below; any other character counts as 0.
         Dim M1 As Integer = 0
         While M1 <= 5
             If TestArray(M1) = "a" Then
@@ -426,8 +426,10 @@ Public Class windo_extraflags
                 VehOptionsArray(M1) = 14
             ElseIf TestArray(M1) = "f" Then
                 VehOptionsArray(M1) = 15
-            Else
+            ElseIf "0123456789".Contains(TestArray(M1)) Then
                 VehOptionsArray(M1) = TestArray(M1)
+            Else
+                VehOptionsArray(M1) = 0
             End If
             M1 = M1 + 1
         End While
