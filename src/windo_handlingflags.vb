@@ -496,8 +496,11 @@ Public Class windo_handlingflags
         cb_handfl27.Checked = False
         cb_handfl26.Checked = False
         cb_handfl25.Checked = False
-        ' The top place carries only three flags, 1000000h to 4000000h, so there is no 8 step
-        ' here.
+        ' The top place carries only three flags, 1000000h to 4000000h, so an 8 here is dropped
+        ' without checking a box.
+        If HandbrakeTRead(6) - 8 >= 0 Then
+            HandbrakeTRead(6) -= 8
+        End If
         If HandbrakeTRead(6) - 4 >= 0 Then
             HandbrakeTRead(6) -= 4
             cb_handfl27.Checked = True
