@@ -199,6 +199,8 @@ Public Class windo_immunity
         ' Read the number before touching any box. Each box change below fires its handler, which
         ' rewrites the text box with the running sum.
         Dim immun_number As Integer = Val(windo_immun_calc_txtbx.Text)
+        ' Keep only the seven enabled weights, so 32 and anything above 255 add no boxes.
+        immun_number = immun_number And 223
 
         'Lazy way to set them Immunities back to off aka 0 in terms of getting the overall immunity
         cb_Imune_9.CheckState = CheckState.Unchecked
