@@ -222,6 +222,7 @@ Public Class windo_oldgtadataconvert
                 For xx = 1 To 32
                     hantb(xx - 1).Text = spc(xx)
                 Next
+                windo_carXML.updateBTN_Click(Nothing, Nothing)
             Else
                 MsgBox("The entered Handling Line is not a valid Vice City Handling Line" & ChrW(13) & ChrW(10) & _
                        "and cannot be converted, please review what you entered.")

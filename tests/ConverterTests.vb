@@ -27,7 +27,7 @@ Public Class ConverterTests
                    Assert.Equal("2.0", Car.EdimenX.Text)
                    Assert.Equal("4", Car.Etransmission.Text)
                    Assert.Equal("d", Car.Engintype.Text)
-                   Assert.Equal("c00b", Car.Ehandlingflag.Text)
+                   Assert.Equal("000c00b", Car.Ehandlingflag.Text)
                    Assert.Equal("1", Car.Erearlight.Text)
                    Convert.rb_VCcolTyp_CC.Checked = True
                    Convert.btn_carcolsdat.PerformClick()
