@@ -20,16 +20,20 @@ Public Class windo_sampleXMLs
         Dim item As ListViewItem
         Dim filename As String = ""
         ' MultiSelect is off, so there is at most one selected item. With none selected, filename
-        ' stays empty and the reader is given the bare folder path.
+        ' stays empty and the import stops here.
         For Each item In ListView2.SelectedItems
             filename = item.Text
         Next
+        If filename = "" Then
+            Exit Sub
+        End If
         ' The relative path resolves against the current working directory, not the program's
         ' folder. The file name must match the first-column text that Load built from the file's
         ' name.
         Dim srdr As New StreamReader("XmlSamples\" & filename)
         Dim dataStr As String
         dataStr = srdr.ReadToEnd()
+        srdr.Close()
 
         ' The lower-cased, space-free copy lets tag and value comparisons ignore case and layout.
         ' Spaces inside values are lost too, so a value written as "a b" is read as "ab".
@@ -745,6 +749,7 @@ Public Class windo_sampleXMLs
             Dim srdr As New StreamReader(sampleFiles(index))
             Dim dataStr As String
             dataStr = srdr.ReadToEnd()
+            srdr.Close()
             Dim stripstr As String = dataStr.Replace(vbTab, "").Replace(vbCrLf, "").Replace(" ", "").ToLower
             Dim stripstro As String = dataStr.Replace(vbTab, "").Replace(vbCrLf, "")
 
