@@ -12,9 +12,11 @@ Public Class windo_wheelmodel
         Else
             windo_wheelmodelid = windo_carXML.Ewheelmodel.Text
             ' The text is compared with numbers, so it is converted to a number first; text that
-            ' isn't numeric throws here, and a number outside the ten ids leaves every button
+            ' isn't numeric is skipped, and it or a number outside the ten ids leaves every button
             ' unchecked.
-            If windo_wheelmodelid = 237 Then
+            If Not IsNumeric(windo_wheelmodelid) Then
+
+            ElseIf windo_wheelmodelid = 237 Then
                 ' Checking a button here raises its CheckedChanged, which writes the same id
                 ' straight back to the editor field.
                 wheel_1.Checked = True
