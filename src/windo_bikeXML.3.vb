@@ -74,7 +74,7 @@ Partial Public Class windo_bikeXML
         xml_outputTXT.Text &= "<vehicle>" & vbCrLf
         xml_outputTXT.Text &= vbTab & "<basic>" & vbCrLf
         xml_outputTXT.Text &= vbTab & vbTab & "<type>bike</type>" & vbCrLf
-        xml_outputTXT.Text &= vbTab & vbTab & "<name>" & Evehiclename.Text & "</name>" & vbCrLf
+        xml_outputTXT.Text &= vbTab & vbTab & "<name>" & Evehiclename.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") & "</name>" & vbCrLf
         ' For example "Bike (Regular)" becomes "bike". Other entries are only lower-cased.
         xml_outputTXT.Text &= vbTab & vbTab & "<anims>" & combo_anims.Text.ToLower.Replace(" (regular)", "") & "</anims>" & vbCrLf
         xml_outputTXT.Text &= vbTab & vbTab & "<comprules>" & Ecomprule.Text & "</comprules>" & vbCrLf

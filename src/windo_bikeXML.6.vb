@@ -94,7 +94,7 @@ Partial Public Class windo_bikeXML
 
 
 				For Each match As Match In FindNameMatche
-					Evehiclename.Text = match.Groups(2).Value
+					Evehiclename.Text = System.Net.WebUtility.HtmlDecode(match.Groups(2).Value)
 				Next
 				For Each match As Match In FindAnimsMatches
 					' The list order must match the item order of combo_anims, because the

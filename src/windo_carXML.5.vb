@@ -108,7 +108,7 @@ Partial Public Class windo_carXML
                     ' once the last match sets the control. Across one line, a greedy (.*) can
                     ' also run from the first opening tag to the last closing tag.
                     For Each Match As Match In mcnam
-                        Evehiclename.Text = Match.Groups(2).Value 'vehicle name to interface
+                        Evehiclename.Text = System.Net.WebUtility.HtmlDecode(Match.Groups(2).Value) 'vehicle name to interface
                     Next
 
                     'Check Anim against animcombobox and set respective selected index

@@ -95,7 +95,7 @@ Public Class windo_sampleXMLs
         Dim matchidw_carregex As MatchCollection = Regex.Matches(stripstr, wheelcorrec_rest_carregex)
         Dim matchidimm_carregex As MatchCollection = Regex.Matches(stripstr, immunity_rest_carregex)
         For Each mat As Match In matchesId_carregex
-            windo_carXML.Evehiclename.Text = mat.Groups(2).Value
+            windo_carXML.Evehiclename.Text = System.Net.WebUtility.HtmlDecode(mat.Groups(2).Value)
         Next
         For Each mat As Match In matchesid2_carregex
             ' The values are lower case because they come from stripstr. These indexes must follow
@@ -770,7 +770,7 @@ Public Class windo_sampleXMLs
             Dim vComment As String = ""
 
             For Each mat As Match In matchId
-                vehicle = mat.Groups(2).Value
+                vehicle = System.Net.WebUtility.HtmlDecode(mat.Groups(2).Value)
             Next
             For Each mat As Match In matchType
                 vType = mat.Groups(2).Value
