@@ -52,7 +52,7 @@ Public Class windo_carcolcharts
 
     ''' <summary>
     ''' Loads cstmcols.txt into the Custom group. The list is cleared before the file is opened, so
-    ''' a missing file throws and leaves the list empty.
+    ''' a missing file leaves the list empty.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ListView1.Clear()
@@ -62,6 +62,7 @@ Public Class windo_carcolcharts
         Dim path As String
         Dim filepath As String = Application.StartupPath
         path = filepath + "\cstmcols.txt"
+        If Not System.IO.File.Exists(path) Then Exit Sub
         Dim sr As New System.IO.StreamReader(path)
         Dim rai As String
         rai = sr.ReadToEnd()
