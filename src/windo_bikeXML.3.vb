@@ -269,14 +269,14 @@ Partial Public Class windo_bikeXML
             ' of it in one go, while the loop keeps walking the unfiltered Text.
             If Not NumberConstraint.Contains(s) Then
                 tValue = tValue.Replace(s, String.Empty)
-                iChanged = 1
+                If i < iCaretPos Then iChanged += 1
             End If
         Next
         ' Assigning a changed Text raises TextChanged again. That second pass finds nothing to
         ' strip, so the filtering does not loop.
         Eimmunity.Text = tValue
-        ' iChanged is 1 however many characters were removed, so the caret steps back by one place
-        ' at most.
+        ' iChanged counts the removed characters that stood before the caret, so the caret steps
+        ' back over each of them.
         Eimmunity.Select(iCaretPos - iChanged, 0)
         ' Holds the filtered value, not the raw keystrokes.
         Eimmuneinput = Eimmunity.Text
@@ -292,7 +292,7 @@ Partial Public Class windo_bikeXML
             ' The same filter as Eimmunity, but checked against EExtraFlagLimiter.
             If Not EExtraFlagLimiter.Contains(s) Then
                 tValue = tValue.Replace(s, String.Empty)
-                iChanged = 1
+                If i < iCaretPos Then iChanged += 1
             End If
         Next
         Eextraflag.Text = tValue

@@ -329,9 +329,9 @@ Partial Public Class windo_bikeXML
                 ' Replace drops every copy of the rejected character at once. A later pass over
                 ' the same character then removes nothing further.
                 Carcol = Carcol.Replace(targetChar, String.Empty)
-                ' skip stays 1 however many characters were dropped. For a single typed key, the
-                ' caret then steps back over the rejected character.
-                skip = 1
+                ' skip counts the dropped characters before the caret, so the caret steps back
+                ' over each of them.
+                If i < selStart Then skip += 1
             End If
         Next
         ' Writing the cleaned text raises TextChanged again. That pass finds nothing to strip and

@@ -391,9 +391,9 @@ Partial Public Class windo_carXML
                     ' Replace removes every occurrence of that character at once. A later repeat
                     ' of the same character finds nothing more to remove.
                     texrem = texrem.Replace(letr2, String.Empty)
-                    ' inset is 1 however many characters were removed. The caret therefore moves
-                    ' back at most one place.
-                    inset = 1
+                    ' inset counts the removed characters before the caret, and the caret moves
+                    ' back by that many places.
+                    If loschleif < cursor Then inset += 1
                 End If
             Next
             ' Assigning Text can raise TextChanged again. That pass finds nothing to strip, so the

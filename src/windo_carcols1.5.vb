@@ -327,9 +327,9 @@ Partial Public Class windo_carcols1
                 ' Replace removes every occurrence of the rejected character, not just the one at
                 ' this index.
                 UserInput = UserInput.Replace(CharReference, String.Empty)
-                ' limit stays 1 however many characters were removed, so the caret moves back by
-                ' at most one position.
-                limit = 1
+                ' limit counts the removed characters before the caret, and the caret moves back
+                ' by that many positions.
+                If i < CaretLocation Then limit += 1
             End If
         Next
         txt_hexbox.Text = UserInput

@@ -241,14 +241,14 @@ Partial Public Class windo_carcols1
             If Not legnet.Contains(c) Then
                 ' Replace removes every copy of this character, not just the one at this position.
                 str = str.Replace(c, String.Empty)
-                invalidCount = 1
+                If i < sStart Then invalidCount += 1
             End If
         Next
         ' Setting Text raises this handler again. The second pass finds nothing to remove and
         ' leaves the text as it is.
         tbox.Text = str
-        ' invalidCount is set to 1 rather than counted, so the caret moves back one place however
-        ' many characters were removed.
+        ' invalidCount counts the removed characters before the caret, so the caret moves back
+        ' past each of them.
         tbox.Select(sStart - invalidCount, 0)
         Timer1.Enabled = True
     End Sub

@@ -618,9 +618,9 @@ Public Class windo_extraflags
     End Sub
 
     ''' <summary>
-    ''' Removes any letter from g to z wherever it appears and moves the caret back one place. For
-    ''' example, typing "g" into "1|2" leaves "12" with the caret after "1". Other characters pass
-    ''' through.
+    ''' Removes any letter from g to z wherever it appears and moves the caret back past each one
+    ''' that stood before it. For example, typing "g" into "1|2" leaves "12" with the caret after
+    ''' "1". Other characters pass through.
     ''' </summary>
     Private Sub extraflags_txtbx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles extraflags_txtbx.TextChanged
         Dim mTempText As String = extraflags_txtbx.Text
@@ -633,7 +633,7 @@ Public Class windo_extraflags
             mCurrChar = extraflags_txtbx.Text.Substring(x, 1)
             If EExtraFlagLimiter.Contains(mCurrChar) Then
                 mTempText = mTempText.Replace(mCurrChar, String.Empty)
-                mOffSet = 1
+                If x < mCursor Then mOffSet += 1
             End If
         Next
 

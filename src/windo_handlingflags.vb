@@ -536,12 +536,12 @@ Public Class windo_handlingflags
         Dim cursorPosition As Integer = txt_handflagenter.SelectionStart
         Dim charcount As Integer
         ' Every character outside the allowed set is removed wherever it occurs. The cursor moves
-        ' back one place if anything was removed.
+        ' back past each removed character that stood before it.
         For i As Integer = 0 To txt_handflagenter.Text.Length - 1
             charfound = txt_handflagenter.Text.Substring(i, 1).ToLower
             If Not EExtraFlagLimiter.Contains(charfound) Then
                 origs = origs.Replace(charfound, String.Empty)
-                charcount = 1
+                If i < cursorPosition Then charcount += 1
             End If
         Next
         txt_handflagenter.Text = origs

@@ -299,12 +299,12 @@ Public Class windo_immunity
             If Not NumberConstraint.Contains(validate) Then
                 ' Replace drops every copy of that character, not just the one at i.
                 newText = newText.Replace(validate, String.Empty)
-                MovedFromAdding = 1
+                If i < selectStart Then MovedFromAdding += 1
             End If
         Next i
 
         windo_immun_calc_txtbx.Text = newText
-        ' The caret steps back one place however many characters were removed.
+        ' The caret steps back past each removed character that stood before it.
         windo_immun_calc_txtbx.Select(selectStart - MovedFromAdding, 0)
     End Sub
 End Class
