@@ -182,6 +182,9 @@ Public Class BikeEditorTests
                    Assert.Contains("<carcol>2,94</carcol>", Bike.xml_outputTXT.Text)
                    Dim Palette = XML_Builder.My.Resources.Resources.carcol_vc
                    Assert.Equal(CarToolTests.PaletteColour(Palette, 94).ToArgb(), Bike.Carcol1Colour_2.BackColor.ToArgb())
+                   Bike.Ecarcol1.Text = "2, "
+                   Bike.UpdateToolStripMenuItem.PerformClick()
+                   Assert.Contains("<carcol>2,0</carcol>", Bike.xml_outputTXT.Text)
                    Bike.btn_carcol_text0colour0toggle.PerformClick()
                    Assert.True(Bike.Carcol1Colour_1.Visible)
                    Assert.False(Bike.Ecarcol1.Visible)

@@ -147,6 +147,18 @@ Public Class CarEditorTests
                    Car.OpenXMLToolStripMenuItem.PerformClick()
                    Assert.Equal("Round Trip", Car.Evehiclename.Text)
                    Assert.Equal(Saved, Car.xml_outputTXT.Text)
+
+                   Car.Evehiclename.Text = "Tom & Jerry <2>"
+                   Car.updateBTN.PerformClick()
+                   Assert.Contains("<name>Tom &amp; Jerry &lt;2&gt;</name>", Car.xml_outputTXT.Text)
+                   IO.File.WriteAllText(Path, Car.xml_outputTXT.Text.Replace("<carcol>1,2</carcol>", String.Concat(Enumerable.Repeat("<carcol>1,2</carcol>", 16))))
+                   NewCar()
+                   UI.AnswerFile(Path)
+                   UI.AnswerMessage("Yes")
+                   Car.OpenXMLToolStripMenuItem.PerformClick()
+                   Assert.Equal("Tom & Jerry <2>", Car.Evehiclename.Text)
+                   Assert.Equal("1,2", Car.Ecarcol16.Text)
+                   Assert.True(Car.cb_carcol16.Checked)
                End Sub)
     End Sub
 

@@ -46,6 +46,11 @@ Public Class CarToolTests
                    Assert.True(SameColour(Color.FromArgb(255, 0, 0), Car.Carcol3Colour_1.BackColor))
                    Assert.Equal("-", Car.Carcol3Colour_3.Text)
                    Assert.True(SameColour(Color.FromArgb(10, 11, 12), Car.Carcol4Colour_4.BackColor))
+                   Car.combo_coltyp5.SelectedIndex = 0
+                   Car.cb_carcol5.Checked = True
+                   Car.updateBTN.PerformClick()
+                   Assert.Equal("1,23", Car.Ecarcol5.Text)
+                   Assert.True(SameColour(PaletteColour(Palette, 23), Car.Carcol5Colour_2.BackColor))
                    Car.btn_carcol_text0colour0toggle.PerformClick()
                    Assert.False(Car.Ecarcol1.Visible)
                    Assert.True(Car.Carcol1Colour_1.Visible)

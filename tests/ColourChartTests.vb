@@ -57,6 +57,9 @@ Public Class ColourChartTests
                                    Assert.Equal({"0,0,0,Black", "10,20,30,Navy"}, IO.File.ReadAllLines(File))
                                    selector.remove_colour_btn.PerformClick()
                                    Assert.True(selector.vc_colours.Enabled)
+                                   IO.File.Delete(File)
+                                   selector.user_colours.PerformClick()
+                                   Assert.Equal(0, selector.ListView1.Items.Count)
                                End Sub)
                        End Sub)
                End Sub)
@@ -94,6 +97,12 @@ Public Class ColourChartTests
                        Charts.drop_carcollist.SelectedIndex = 1
                        Charts.drop_carcollist.SelectedIndex = 0
                        Assert.Equal("5,6", Charts.txt_carcolstext.Text)
+                       Charts.txt_carcolstext.Text = "a,6"
+                       Charts.btn_localupdate.PerformClick()
+                       Charts.drop_carcollist.SelectedIndex = 1
+                       Charts.drop_carcollist.SelectedIndex = 0
+                       Assert.Equal(Color.Transparent, Charts.coloursample1.BackColor)
+                       Charts.btn_resetcarcol.PerformClick()
                        ClickOn(Charts.Panel1)
                        Charts.ListView1.Items(9).Selected = True
                        Charts.btn_selectcolupdate.PerformClick()
@@ -144,6 +153,9 @@ Public Class ColourChartTests
                                Charts.Button6.PerformClick()
                                Assert.Equal(1, Charts.ListView1.Items.Count)
                                Assert.Equal(Color.FromArgb(1, 2, 3).ToArgb(), Charts.ListView1.Items(0).BackColor.ToArgb())
+                               IO.File.Delete(File)
+                               Charts.Button6.PerformClick()
+                               Assert.Equal(0, Charts.ListView1.Items.Count)
                            Finally
                                Charts.Close()
                            End Try

@@ -37,6 +37,12 @@ Public Class FlagWindowTests
                            Assert.False(flags.hornsett1.Checked)
                        End Sub)
                    Assert.Contains("<extraflags>100210</extraflags>", Car.xml_outputTXT.Text)
+                   UseWindow(Of XML_Builder.windo_extraflags)(Car.btn_extrflags,
+                       Sub(flags)
+                           flags.extraflags_txtbx.Text = "10021 "
+                           flags.btn_extraflagupd.PerformClick()
+                       End Sub)
+                   Assert.Equal("100210", Car.Eextraflag.Text)
                End Sub)
     End Sub
 
@@ -107,6 +113,10 @@ Public Class FlagWindowTests
                            Assert.True(flags.cb_handfl2.Checked)
                        End Sub)
                    Assert.Equal("000c00b", Car.Ehandlingflag.Text)
+                   Car.Ehandlingflag.Text = "9000000"
+                   UseWindow(Of XML_Builder.windo_handlingflags)(Car.btn_handflags,
+                       Sub(flags) Assert.False(flags.cb_handfl26.Checked OrElse flags.cb_handfl27.Checked))
+                   Assert.Equal("1000000", Car.Ehandlingflag.Text)
                End Sub)
     End Sub
 
@@ -134,6 +144,10 @@ Public Class FlagWindowTests
                            Assert.False(immunity.cb_Imune_8.Checked)
                        End Sub)
                    Assert.Equal("66", Car.Eimmunity.Text)
+                   Car.Eimmunity.Text = "96"
+                   UseWindow(Of XML_Builder.windo_immunity)(Car.btn_immuncalc,
+                       Sub(immunity) Assert.False(immunity.cb_Imune_5.Checked OrElse immunity.cb_Imune_1.Checked))
+                   Assert.Equal("64", Car.Eimmunity.Text)
                End Sub)
     End Sub
 
@@ -148,6 +162,10 @@ Public Class FlagWindowTests
                    Car.Ewheelmodel.Text = "256"
                    UseWindow(Of XML_Builder.windo_wheelmodel)(Car.btn_wheelmdl,
                        Sub(wheels) Assert.True(wheels.wheel_10.Checked))
+                   Car.Ewheelmodel.Text = "wheel"
+                   UseWindow(Of XML_Builder.windo_wheelmodel)(Car.btn_wheelmdl,
+                       Sub(wheels) Assert.Equal("wheel", wheels.windo_wheelmodelid))
+                   Assert.Equal("wheel", Car.Ewheelmodel.Text)
                End Sub)
     End Sub
 End Class

@@ -15,6 +15,9 @@ Public Class SampleAndArchiveTests
                                  For Each Row As ListViewItem In Samples.ListView2.Items
                                      Rows.Add(String.Join("|", Row.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text)))
                                  Next
+                                 Samples.ListView2.SelectedItems.Clear()
+                                 UI.AnswerMessage("Yes")
+                                 Samples.LoadXMLToolStripMenuItem.PerformClick()
                                  Samples.ListView2.Items.Cast(Of ListViewItem).First(Function(r) r.Text = "sample_taxi.xml").Selected = True
                                  UI.AnswerMessage("Yes")
                                  Samples.LoadXMLToolStripMenuItem.PerformClick()
