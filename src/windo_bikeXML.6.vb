@@ -238,8 +238,8 @@ Partial Public Class windo_bikeXML
 				Dim FilteredColorz As String = Colorz.Replace("><", ">" & vbCrLf & "<")
 
 				' Slots 1 to 16 are used and slot 0 stays empty, because the counter is raised
-				' before each store. Together, all four colour kinds may hold at most 16 entries;
-				' a 17th throws IndexOutOfRangeException.
+				' before each store. Together, all four colour kinds fill at most 16 slots; entries
+				' past the 16th are left out.
 				Dim Everything(16) As Object
 				Dim Everything2(16) As Object
 				Dim EverythingCntr As Integer = 0
@@ -262,7 +262,7 @@ Partial Public Class windo_bikeXML
 				For I As Integer = 0 To 15
 					' Unused slots are Nothing, which VB compares as equal to "", so they are
 					' skipped along with empty elements.
-					If myArray(Cntr3) <> "" Then
+					If myArray(Cntr3) <> "" AndAlso EverythingCntr < 16 Then
 						EverythingCntr = EverythingCntr + 1
 						' The kinds are appended in a fixed order: carcol, then carcol4, rgbcol
 						' and rgbcol4. For example, 3 carcol and 2 rgbcol entries fill slots 1–3
@@ -286,7 +286,7 @@ Partial Public Class windo_bikeXML
 
 				Cntr3 = 0
 				For I As Integer = 0 To 15
-					If myArray4(Cntr3) <> "" Then
+					If myArray4(Cntr3) <> "" AndAlso EverythingCntr < 16 Then
 						EverythingCntr = EverythingCntr + 1
 						Everything(EverythingCntr) = myArray4(Cntr3)
 						Everything2(EverythingCntr) = "Carcol4"
@@ -307,7 +307,7 @@ Partial Public Class windo_bikeXML
 
 				Cntr3 = 0
 				For I As Integer = 0 To 15
-					If myArray_RGB(Cntr3) <> "" Then
+					If myArray_RGB(Cntr3) <> "" AndAlso EverythingCntr < 16 Then
 						EverythingCntr = EverythingCntr + 1
 						Everything(EverythingCntr) = myArray_RGB(Cntr3)
 						Everything2(EverythingCntr) = "RGBcol"
@@ -328,7 +328,7 @@ Partial Public Class windo_bikeXML
 
 				Cntr3 = 0
 				For I As Integer = 0 To 15
-					If myArray_RGB4(Cntr3) <> "" Then
+					If myArray_RGB4(Cntr3) <> "" AndAlso EverythingCntr < 16 Then
 						EverythingCntr = EverythingCntr + 1
 						Everything(EverythingCntr) = myArray_RGB4(Cntr3)
 						Everything2(EverythingCntr) = "RGBcol4"

@@ -254,7 +254,7 @@ Public Class windo_sampleXMLs
         ' rgbcol4, whatever their order in the file. For example, two carcol and one rgbcol give
         ' slots 1 and 2 "Carcol" and slot 3 "RGBcol".
         For indexK = 0 To 15
-            If carcol(indexK) <> "" Then
+            If carcol(indexK) <> "" AndAlso CarcolCounter < 16 Then
                 CarcolCounter += 1
                 Carcolors(CarcolCounter) = carcol(indexK)
                 Coltypes(CarcolCounter) = "Carcol"
@@ -270,7 +270,7 @@ Public Class windo_sampleXMLs
         Next
         indexK = 0
         For indexK = 0 To 15
-            If carcol4(indexK) <> "" Then
+            If carcol4(indexK) <> "" AndAlso CarcolCounter < 16 Then
                 CarcolCounter += 1
                 Carcolors(CarcolCounter) = carcol4(indexK)
                 Coltypes(CarcolCounter) = "Carcol4"
@@ -287,7 +287,7 @@ Public Class windo_sampleXMLs
         Next
         indexK = 0
         For indexK = 0 To 15
-            If rgbcol(indexK) <> "" Then
+            If rgbcol(indexK) <> "" AndAlso CarcolCounter < 16 Then
                 CarcolCounter += 1
                 Carcolors(CarcolCounter) = rgbcol(indexK)
                 Coltypes(CarcolCounter) = "RGBcol"
@@ -304,7 +304,7 @@ Public Class windo_sampleXMLs
         Next
         indexK = 0
         For indexK = 0 To 15
-            If rgbcol4(indexK) <> "" Then
+            If rgbcol4(indexK) <> "" AndAlso CarcolCounter < 16 Then
                 CarcolCounter += 1
                 Carcolors(CarcolCounter) = rgbcol4(indexK)
                 Coltypes(CarcolCounter) = "RGBcol4"

@@ -105,6 +105,15 @@ Public Class BikeEditorTests
                    Assert.Equal("Moped", Bike.combo_classtype.Text)
                    Assert.False(Bike.CBwhlsclcorrec.Checked)
                    Assert.Equal(Saved, Bike.xml_outputTXT.Text)
+
+                   Bike.Evehiclename.Text = "Tom & Jerry"
+                   Bike.UpdateToolStripMenuItem.PerformClick()
+                   IO.File.WriteAllText(Path, Bike.xml_outputTXT.Text.Replace("<carcol4>1,2,3,4</carcol4>", "<carcol>5,6</carcol>" & String.Concat(Enumerable.Repeat("<carcol4>1,2,3,4</carcol4>", 16))))
+                   UI.AnswerFile(Path)
+                   UI.AnswerMessage("Yes")
+                   Bike.OpenXMLToolStripMenuItem.PerformClick()
+                   Assert.Equal("Tom & Jerry", Bike.Evehiclename.Text)
+                   Assert.Equal("1,2,3,4", Bike.Ecarcol16.Text)
                End Sub)
     End Sub
 
