@@ -304,6 +304,7 @@ Partial Public Class windo_carcols1
         Dim sr As System.IO.StreamReader = New System.IO.StreamReader(filename)
         Dim texttoprocess As String
         readertext = sr.ReadToEnd
+        sr.Close()
         texttoprocess = readertext
 
         Dim s1 As String = texttoprocess.Replace(ControlChars.Quote, "")
