@@ -12,10 +12,10 @@ Public Class windo_oldgtadataconvert
         Dim ccode As String = txt_defaultide.Text
         ' Tabs, line breaks and spaces are removed and the text is lowercased, so names match the
         ' lowercase literals compared below.
-        Dim ucase As String = ccode.Replace(ChrW(9), "").Replace(ChrW(13) & ChrW(10), "").Replace(" ", "").ToLower
+        Dim cleanLine As String = ccode.Replace(ChrW(9), "").Replace(ChrW(13) & ChrW(10), "").Replace(" ", "").ToLower
 
         If rb_def_iii.Checked = True Then
-            Dim spc() As Object = ucase.Split(New Char() {","c})
+            Dim spc() As Object = cleanLine.Split(New Char() {","c})
             ' An III default line has 12 values. Index 6 is the class type and indexes 7 to 11 go
             ' to the editor fields.
             If spc.Length = 12 Then
@@ -112,7 +112,7 @@ Public Class windo_oldgtadataconvert
         End If
 
         If rb_def_vc.Checked = True Then
-            Dim spc() As Object = ucase.Split(New Char() {","c})
+            Dim spc() As Object = cleanLine.Split(New Char() {","c})
             ' A Vice City line has 13 values. The anims value at index 6 shifts every later field
             ' one place along compared with III.
             If spc.Length = 13 Then
@@ -205,9 +205,9 @@ Public Class windo_oldgtadataconvert
         Dim ccode As String = txt_handlingcfg.Text
         ' Spaces become "#" and the text is split on "#". The handling line therefore has to be
         ' single-space separated, which the TextChanged handler enforces.
-        Dim ucase As String = ccode.Replace(ChrW(9), "").Replace(ChrW(13) & ChrW(10), "").Replace(" ", "#").ToLower
+        Dim cleanLine As String = ccode.Replace(ChrW(9), "").Replace(ChrW(13) & ChrW(10), "").Replace(" ", "#").ToLower
         If rb_han_vc.Checked = True Then
-            Dim spc() As Object = ucase.Split(New Char() {"#"c})
+            Dim spc() As Object = cleanLine.Split(New Char() {"#"c})
             Dim hantb As TextBox() = {windo_carXML.Emass, windo_carXML.EdimenX, windo_carXML.EdimenY, windo_carXML.EdimenZ, _
                                    windo_carXML.EcomassX, windo_carXML.EcomassY, windo_carXML.EcomassZ, windo_carXML.Esubmerg, _
                                    windo_carXML.Etractmulti, windo_carXML.Etractloss, windo_carXML.Etractbias, windo_carXML.Enumgears, _
@@ -230,7 +230,7 @@ Public Class windo_oldgtadataconvert
         End If
 
         If rb_han_iii.Checked = True Then
-            Dim spc() As Object = ucase.Split(New Char() {"#"c})
+            Dim spc() As Object = cleanLine.Split(New Char() {"#"c})
             ' An III line has one value fewer than a Vice City line because it has no anti-dive
             ' value. spc(28) is suspension bias, spc(29) the flags, and Esuspantidive is left
             ' unchanged.
@@ -279,10 +279,10 @@ Public Class windo_oldgtadataconvert
     Private Sub btn_carcolsdat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_carcolsdat.Click
         Dim ccode As String = txt_carcolsdat.Text
         ' A lone line feed is also removed here, unlike the other two conversions.
-        Dim ucase As String = ccode.Replace(ChrW(9), "").Replace(ChrW(13) & ChrW(10), "").Replace(" ", "").Replace(ChrW(10), "").ToLower
+        Dim cleanLine As String = ccode.Replace(ChrW(9), "").Replace(ChrW(13) & ChrW(10), "").Replace(" ", "").Replace(ChrW(10), "").ToLower
         Dim carray(15) As Object
         If rb_col_vc.Checked = True Then
-            Dim spc() As Object = ucase.Split(New Char() {","c})
+            Dim spc() As Object = cleanLine.Split(New Char() {","c})
             ' At least the name and one pair are needed before spc(1) and spc(2) can be read.
             ' Because of that, the non-short-circuit And below stays in range.
             If spc.Length > 2 Then
@@ -346,7 +346,7 @@ Public Class windo_oldgtadataconvert
         End If
 
         If rb_col_iii.Checked = True Then
-            Dim spc() As Object = ucase.Split(New Char() {","c})
+            Dim spc() As Object = cleanLine.Split(New Char() {","c})
             If spc.Length > 2 Then
                 If spc.Length > 33 Then
                     MsgBox("Too Many Carcols!")
