@@ -409,8 +409,8 @@ Public Class windo_carcolcharts
             If txt_carcolstext.Text <> "" Then
                 ' Carcol expects two palette indices, such as "3,7". Any extra fields are ignored
                 ' and dropped when the text is rewritten.
-                Dim creepcol = txt_carcolstext.Text.Split(",")
-                If creepcol.Length >= 2 AndAlso IsCarcolIndex(creepcol(0)) AndAlso IsCarcolIndex(creepcol(1)) Then
+                Dim carcolParts = txt_carcolstext.Text.Split(",")
+                If carcolParts.Length >= 2 AndAlso IsCarcolIndex(carcolParts(0)) AndAlso IsCarcolIndex(carcolParts(1)) Then
                     ' Indices are always looked up in the Vice City chart, whichever chart is
                     ' currently shown.
                     Dim rgbvalue2 As String = My.Resources.carcol_vc
@@ -419,23 +419,23 @@ Public Class windo_carcolcharts
                     ' A negative or non-numeric field clears the previews instead. An index above
                     ' 94 becomes 0 and is reported:
                     ' "3,120" becomes "3,0" with Carcol 2 [120] listed.
-                    If creepcol(0) > 94 Then
+                    If carcolParts(0) > 94 Then
                         CarcolChageCol1 = 1
-                        CarcolChatext1 = creepcol(0)
-                        creepcol(0) = "0"
+                        CarcolChatext1 = carcolParts(0)
+                        carcolParts(0) = "0"
                     End If
-                    If creepcol(1) > 94 Then
+                    If carcolParts(1) > 94 Then
                         CarcolChageCol2 = 1
-                        CarcolChatext2 = creepcol(1)
-                        creepcol(1) = "0"
+                        CarcolChatext2 = carcolParts(1)
+                        carcolParts(1) = "0"
                     End If
                     ' The clamped text is written back, and Carcol_Updater stores it once the
                     ' message below is shown.
-                    txt_carcolstext.Text = creepcol(0) & "," & creepcol(1)
-                    Dim bosBOBOS = lines(creepcol(0)).Split(",")
-                    Dim bosBOBOS2 = lines(creepcol(1)).Split(",")
-                    coloursample1.BackColor = Color.FromArgb(bosBOBOS(0), bosBOBOS(1), bosBOBOS(2))
-                    coloursample2.BackColor = Color.FromArgb(bosBOBOS2(0), bosBOBOS2(1), bosBOBOS2(2))
+                    txt_carcolstext.Text = carcolParts(0) & "," & carcolParts(1)
+                    Dim swatchRGB1 = lines(carcolParts(0)).Split(",")
+                    Dim swatchRGB2 = lines(carcolParts(1)).Split(",")
+                    coloursample1.BackColor = Color.FromArgb(swatchRGB1(0), swatchRGB1(1), swatchRGB1(2))
+                    coloursample2.BackColor = Color.FromArgb(swatchRGB2(0), swatchRGB2(1), swatchRGB2(2))
                     coloursample3.BackColor = Color.Transparent
                     coloursample4.BackColor = Color.Transparent
                 Else
@@ -448,42 +448,42 @@ Public Class windo_carcolcharts
 
         If drop_coltype.SelectedIndex = 1 Then
             If txt_carcolstext.Text <> "" Then
-                Dim creepcol = txt_carcolstext.Text.Split(",")
+                Dim carcolParts = txt_carcolstext.Text.Split(",")
                 ' Carcol4 expects four indices, with the same 94 limit and Vice City lookup as
                 ' Carcol.
-                If creepcol.Length >= 4 AndAlso IsCarcolIndex(creepcol(0)) AndAlso IsCarcolIndex(creepcol(1)) AndAlso IsCarcolIndex(creepcol(2)) AndAlso IsCarcolIndex(creepcol(3)) Then
+                If carcolParts.Length >= 4 AndAlso IsCarcolIndex(carcolParts(0)) AndAlso IsCarcolIndex(carcolParts(1)) AndAlso IsCarcolIndex(carcolParts(2)) AndAlso IsCarcolIndex(carcolParts(3)) Then
                     Dim rgbvalue2 As String = My.Resources.carcol_vc
                     Dim readdocs2 = rgbvalue2.Replace("""", "")
                     Dim lines() As String = readdocs2.Split(vbCrLf)
-                    If creepcol(0) > 94 Then
+                    If carcolParts(0) > 94 Then
                         CarcolChageCol1 = 1
-                        CarcolChatext1 = creepcol(0)
-                        creepcol(0) = "0"
+                        CarcolChatext1 = carcolParts(0)
+                        carcolParts(0) = "0"
                     End If
-                    If creepcol(1) > 94 Then
+                    If carcolParts(1) > 94 Then
                         CarcolChageCol2 = 1
-                        CarcolChatext2 = creepcol(1)
-                        creepcol(1) = "0"
+                        CarcolChatext2 = carcolParts(1)
+                        carcolParts(1) = "0"
                     End If
-                    If creepcol(2) > 94 Then
+                    If carcolParts(2) > 94 Then
                         CarcolChageCol3 = 1
-                        CarcolChatext3 = creepcol(2)
-                        creepcol(2) = "0"
+                        CarcolChatext3 = carcolParts(2)
+                        carcolParts(2) = "0"
                     End If
-                    If creepcol(3) > 94 Then
+                    If carcolParts(3) > 94 Then
                         CarcolChageCol4 = 1
-                        CarcolChatext4 = creepcol(3)
-                        creepcol(3) = "0"
+                        CarcolChatext4 = carcolParts(3)
+                        carcolParts(3) = "0"
                     End If
-                    txt_carcolstext.Text = creepcol(0) & "," & creepcol(1) & "," & creepcol(2) & "," & creepcol(3)
-                    Dim bosBOBOS = lines(creepcol(0)).Split(",")
-                    Dim bosBOBOS2 = lines(creepcol(1)).Split(",")
-                    Dim bosBOBOS3 = lines(creepcol(2)).Split(",")
-                    Dim bosBOBOS4 = lines(creepcol(3)).Split(",")
-                    coloursample1.BackColor = Color.FromArgb(bosBOBOS(0), bosBOBOS(1), bosBOBOS(2))
-                    coloursample2.BackColor = Color.FromArgb(bosBOBOS2(0), bosBOBOS2(1), bosBOBOS2(2))
-                    coloursample3.BackColor = Color.FromArgb(bosBOBOS3(0), bosBOBOS3(1), bosBOBOS3(2))
-                    coloursample4.BackColor = Color.FromArgb(bosBOBOS4(0), bosBOBOS4(1), bosBOBOS4(2))
+                    txt_carcolstext.Text = carcolParts(0) & "," & carcolParts(1) & "," & carcolParts(2) & "," & carcolParts(3)
+                    Dim swatchRGB1 = lines(carcolParts(0)).Split(",")
+                    Dim swatchRGB2 = lines(carcolParts(1)).Split(",")
+                    Dim swatchRGB3 = lines(carcolParts(2)).Split(",")
+                    Dim swatchRGB4 = lines(carcolParts(3)).Split(",")
+                    coloursample1.BackColor = Color.FromArgb(swatchRGB1(0), swatchRGB1(1), swatchRGB1(2))
+                    coloursample2.BackColor = Color.FromArgb(swatchRGB2(0), swatchRGB2(1), swatchRGB2(2))
+                    coloursample3.BackColor = Color.FromArgb(swatchRGB3(0), swatchRGB3(1), swatchRGB3(2))
+                    coloursample4.BackColor = Color.FromArgb(swatchRGB4(0), swatchRGB4(1), swatchRGB4(2))
                 Else
                     BadColour()
                 End If
@@ -494,25 +494,25 @@ Public Class windo_carcolcharts
 
         If drop_coltype.SelectedIndex = 2 Then
             If txt_carcolstext.Text <> "" Then
-                Dim creepcol = txt_carcolstext.Text.Split(",")
+                Dim carcolParts = txt_carcolstext.Text.Split(",")
                 ' RGBcol expects six channel values, two colours of three.
-                If creepcol.Length >= 6 Then
+                If carcolParts.Length >= 6 Then
                     For i = 0 To 5
                         ' Each channel is clamped to 0..255: "300,-5,10, 0,0,0" becomes "255,0,10,
                         ' 0,0,0". The space after a comma survives Split and is accepted by the
                         ' numeric conversion. A piece that is not a number becomes 0.
-                        If Not IsNumeric(creepcol(i)) Then creepcol(i) = 0
-                        If creepcol(i) > 255 Then
-                            creepcol(i) = 255
-                        ElseIf creepcol(i) < 0 Then
-                            creepcol(i) = 0
+                        If Not IsNumeric(carcolParts(i)) Then carcolParts(i) = 0
+                        If carcolParts(i) > 255 Then
+                            carcolParts(i) = 255
+                        ElseIf carcolParts(i) < 0 Then
+                            carcolParts(i) = 0
                         End If
                     Next
                     ' The text is rebuilt with ", " between colours, the same layout
                     ' btn_selectcolupdate writes.
-                    txt_carcolstext.Text = creepcol(0) & "," & creepcol(1) & "," & creepcol(2) & ", " & creepcol(3) & "," & creepcol(4) & "," & creepcol(5)
-                    coloursample1.BackColor = Color.FromArgb(creepcol(0), creepcol(1), creepcol(2))
-                    coloursample2.BackColor = Color.FromArgb(creepcol(3), creepcol(4), creepcol(5))
+                    txt_carcolstext.Text = carcolParts(0) & "," & carcolParts(1) & "," & carcolParts(2) & ", " & carcolParts(3) & "," & carcolParts(4) & "," & carcolParts(5)
+                    coloursample1.BackColor = Color.FromArgb(carcolParts(0), carcolParts(1), carcolParts(2))
+                    coloursample2.BackColor = Color.FromArgb(carcolParts(3), carcolParts(4), carcolParts(5))
                     coloursample3.BackColor = Color.Transparent
                     coloursample4.BackColor = Color.Transparent
                 Else
@@ -525,23 +525,23 @@ Public Class windo_carcolcharts
 
         If drop_coltype.SelectedIndex = 3 Then
             If txt_carcolstext.Text <> "" Then
-                Dim creepcol = txt_carcolstext.Text.Split(",")
+                Dim carcolParts = txt_carcolstext.Text.Split(",")
                 ' RGBcol4 expects twelve channel values, four colours of three, clamped the same
                 ' way.
-                If creepcol.Length >= 12 Then
+                If carcolParts.Length >= 12 Then
                     For i = 0 To 11
-                        If Not IsNumeric(creepcol(i)) Then creepcol(i) = 0
-                        If creepcol(i) > 255 Then
-                            creepcol(i) = 255
-                        ElseIf creepcol(i) < 0 Then
-                            creepcol(i) = 0
+                        If Not IsNumeric(carcolParts(i)) Then carcolParts(i) = 0
+                        If carcolParts(i) > 255 Then
+                            carcolParts(i) = 255
+                        ElseIf carcolParts(i) < 0 Then
+                            carcolParts(i) = 0
                         End If
                     Next
-                    txt_carcolstext.Text = creepcol(0) & "," & creepcol(1) & "," & creepcol(2) & ", " & creepcol(3) & "," & creepcol(4) & "," & creepcol(5) & ", " & creepcol(6) & "," & creepcol(7) & "," & creepcol(8) & ", " & creepcol(9) & "," & creepcol(10) & "," & creepcol(11)
-                    coloursample1.BackColor = Color.FromArgb(creepcol(0), creepcol(1), creepcol(2))
-                    coloursample2.BackColor = Color.FromArgb(creepcol(3), creepcol(4), creepcol(5))
-                    coloursample3.BackColor = Color.FromArgb(creepcol(6), creepcol(7), creepcol(8))
-                    coloursample4.BackColor = Color.FromArgb(creepcol(9), creepcol(10), creepcol(11))
+                    txt_carcolstext.Text = carcolParts(0) & "," & carcolParts(1) & "," & carcolParts(2) & ", " & carcolParts(3) & "," & carcolParts(4) & "," & carcolParts(5) & ", " & carcolParts(6) & "," & carcolParts(7) & "," & carcolParts(8) & ", " & carcolParts(9) & "," & carcolParts(10) & "," & carcolParts(11)
+                    coloursample1.BackColor = Color.FromArgb(carcolParts(0), carcolParts(1), carcolParts(2))
+                    coloursample2.BackColor = Color.FromArgb(carcolParts(3), carcolParts(4), carcolParts(5))
+                    coloursample3.BackColor = Color.FromArgb(carcolParts(6), carcolParts(7), carcolParts(8))
+                    coloursample4.BackColor = Color.FromArgb(carcolParts(9), carcolParts(10), carcolParts(11))
                 Else
                     BadColour()
                 End If
