@@ -90,16 +90,16 @@ Partial Public Class windo_carcols1
         '####      FILTER COLOURS BY CATEGORY        #####
 
         ' - Bikes - 
-        Dim arysilve2992() As Integer = New Integer() {0, 1, 29, 30, 31, 32, 33, 34, 36, 37, 38, 39, 49, 69, 70, 85, 88, 102, 129}
+        Dim silverRows() As Integer = New Integer() {0, 1, 29, 30, 31, 32, 33, 34, 36, 37, 38, 39, 49, 69, 70, 85, 88, 102, 129}
 
         '+++++++++++++++++++++++++++++++++++++++++++
 
         ' -- Hides The Category --
 
-        For Itemlooper As Integer = 0 To arysilve2992.Length - 1
+        For Itemlooper As Integer = 0 To silverRows.Length - 1
             ' Each index must be below the number of rows loaded from the resource, or Items
             ' throws. Only the text turns silver; the row stays visible and selectable.
-            ListView1.Items(arysilve2992(Itemlooper)).ForeColor = Color.Silver
+            ListView1.Items(silverRows(Itemlooper)).ForeColor = Color.Silver
         Next Itemlooper
     End Sub
 #End Region
@@ -153,15 +153,15 @@ Partial Public Class windo_carcols1
         '####      FILTER COLOURS BY CATEGORY        #####
 
         ' - Bikes - 
-        Dim arysilve2992() As Integer = New Integer() {0, 4, 10, 40, 41, 42, 52, 60, 61, 62, 70, 71, 90, 91}
+        Dim silverRows() As Integer = New Integer() {0, 4, 10, 40, 41, 42, 52, 60, 61, 62, 70, 71, 90, 91}
 
 
         '+++++++++++++++++++++++++++++++++++++++++++
 
         ' -- Hides The Category --
 
-        For Itemlooper As Integer = 0 To arysilve2992.Length - 1
-            ListView1.Items(arysilve2992(Itemlooper)).ForeColor = Color.Silver
+        For Itemlooper As Integer = 0 To silverRows.Length - 1
+            ListView1.Items(silverRows(Itemlooper)).ForeColor = Color.Silver
 
         Next Itemlooper
 
@@ -215,15 +215,15 @@ Partial Public Class windo_carcols1
         '####      FILTER COLOURS BY CATEGORY        #####
 
         ' - Bikes - 
-        Dim arysilve2992() As Integer = New Integer() {0, 4, 10, 40, 41, 42, 50, 52, 60, 61, 62, 70, 71, 90, 91}
+        Dim silverRows() As Integer = New Integer() {0, 4, 10, 40, 41, 42, 50, 52, 60, 61, 62, 70, 71, 90, 91}
 
 
         '+++++++++++++++++++++++++++++++++++++++++++
 
         ' -- Hides The Category --
 
-        For Itemlooper As Integer = 0 To arysilve2992.Length - 1
-            ListView1.Items(arysilve2992(Itemlooper)).ForeColor = Color.Silver
+        For Itemlooper As Integer = 0 To silverRows.Length - 1
+            ListView1.Items(silverRows(Itemlooper)).ForeColor = Color.Silver
 
         Next Itemlooper
 
@@ -276,14 +276,14 @@ Partial Public Class windo_carcols1
         '####      FILTER COLOURS BY CATEGORY        #####
 
         ' - Bikes - BIKECOLOURS ONLY
-        Dim arysilve2992() As Integer = New Integer() {0, 4, 30, 36, 37, 40, 43, 44, 45, 53, 54, 66, 75, 83, 91, 95, 101, 115, 116, 117}
+        Dim silverRows() As Integer = New Integer() {0, 4, 30, 36, 37, 40, 43, 44, 45, 53, 54, 66, 75, 83, 91, 95, 101, 115, 116, 117}
 
         '+++++++++++++++++++++++++++++++++++++++++++
 
         ' -- Hides The Category --
 
-        For Itemlooper As Integer = 0 To arysilve2992.Length - 1
-            ListView1.Items(arysilve2992(Itemlooper)).ForeColor = Color.Silver
+        For Itemlooper As Integer = 0 To silverRows.Length - 1
+            ListView1.Items(silverRows(Itemlooper)).ForeColor = Color.Silver
 
         Next Itemlooper
     End Sub
@@ -388,8 +388,8 @@ Partial Public Class windo_carcols1
         Custom_Pass_Selected_To_ColPick()
 
         For Each itmq5 As ListViewItem In ListView1.SelectedItems
-            Dim riral5, grnl5, blul5 As Byte
-            riral5 = ListView1.SelectedItems(0).BackColor.R
+            Dim redl5, grnl5, blul5 As Byte
+            redl5 = ListView1.SelectedItems(0).BackColor.R
             grnl5 = ListView1.SelectedItems(0).BackColor.G
             blul5 = ListView1.SelectedItems(0).BackColor.B
 
@@ -398,23 +398,23 @@ Partial Public Class windo_carcols1
             ' The checked slot radio button decides which of the four slots takes the picked
             ' colour. Each filled slot gets the swatch colour and its "R,G,B" text.
             If CDE_Col1.Checked = True Then
-                CDE_Col1.BackColor = Color.FromArgb(CInt(riral5), CInt(grnl5), CInt(blul5))
-                CDE_Col1RGB.Text = CStr(riral5) + "," + CStr(grnl5) + "," + CStr(blul5)
+                CDE_Col1.BackColor = Color.FromArgb(CInt(redl5), CInt(grnl5), CInt(blul5))
+                CDE_Col1RGB.Text = CStr(redl5) + "," + CStr(grnl5) + "," + CStr(blul5)
             End If
 
             If CDE_Col2.Checked = True Then
-                CDE_Col2.BackColor = Color.FromArgb(CInt(riral5), CInt(grnl5), CInt(blul5))
-                CDE_Col2RGB.Text = CStr(riral5) + "," + CStr(grnl5) + "," + CStr(blul5)
+                CDE_Col2.BackColor = Color.FromArgb(CInt(redl5), CInt(grnl5), CInt(blul5))
+                CDE_Col2RGB.Text = CStr(redl5) + "," + CStr(grnl5) + "," + CStr(blul5)
             End If
 
             If CDE_Col3.Checked = True Then
-                CDE_Col3.BackColor = Color.FromArgb(CInt(riral5), CInt(grnl5), CInt(blul5))
-                CDE_Col3RGB.Text = CStr(riral5) + "," + CStr(grnl5) + "," + CStr(blul5)
+                CDE_Col3.BackColor = Color.FromArgb(CInt(redl5), CInt(grnl5), CInt(blul5))
+                CDE_Col3RGB.Text = CStr(redl5) + "," + CStr(grnl5) + "," + CStr(blul5)
             End If
 
             If CDE_Col4.Checked = True Then
-                CDE_Col4.BackColor = Color.FromArgb(CInt(riral5), CInt(grnl5), CInt(blul5))
-                CDE_Col4RGB.Text = CStr(riral5) + "," + CStr(grnl5) + "," + CStr(blul5)
+                CDE_Col4.BackColor = Color.FromArgb(CInt(redl5), CInt(grnl5), CInt(blul5))
+                CDE_Col4RGB.Text = CStr(redl5) + "," + CStr(grnl5) + "," + CStr(blul5)
             End If
 
 
