@@ -56,7 +56,6 @@ Public Class windo_carcolcharts
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ListView1.Clear()
-        Dim readdocs As String
         Dim lines() As String
         Dim item As ListViewItem
         Dim path As String
@@ -67,9 +66,8 @@ Public Class windo_carcolcharts
         Dim rai As String
         rai = sr.ReadToEnd()
         sr.Close()
-        readdocs = rai
 
-        rai = readdocs.Replace("""", "")
+        rai = rai.Replace("""", "")
 
         ' The string argument converts to its first Char, so this splits on the carriage return
         ' only. Every piece after the first keeps a leading line feed, which the numeric

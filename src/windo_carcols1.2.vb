@@ -302,12 +302,10 @@ Partial Public Class windo_carcols1
         ' If cstmcols.txt is not in the startup folder, the palette is left empty.
         If Not System.IO.File.Exists(filename) Then Exit Sub
         Dim sr As System.IO.StreamReader = New System.IO.StreamReader(filename)
-        Dim texttoprocess As String
         readertext = sr.ReadToEnd
         sr.Close()
-        texttoprocess = readertext
 
-        Dim s1 As String = texttoprocess.Replace(ControlChars.Quote, "")
+        Dim s1 As String = readertext.Replace(ControlChars.Quote, "")
 
         Dim splitprocessing() = s1.Split(Chr(13))
 
@@ -398,22 +396,22 @@ Partial Public Class windo_carcols1
             ' The checked slot radio button decides which of the four slots takes the picked
             ' colour. Each filled slot gets the swatch colour and its "R,G,B" text.
             If CDE_Col1.Checked = True Then
-                CDE_Col1.BackColor = Color.FromArgb(CInt(redl5), CInt(grnl5), CInt(blul5))
+                CDE_Col1.BackColor = Color.FromArgb(redl5, grnl5, blul5)
                 CDE_Col1RGB.Text = CStr(redl5) + "," + CStr(grnl5) + "," + CStr(blul5)
             End If
 
             If CDE_Col2.Checked = True Then
-                CDE_Col2.BackColor = Color.FromArgb(CInt(redl5), CInt(grnl5), CInt(blul5))
+                CDE_Col2.BackColor = Color.FromArgb(redl5, grnl5, blul5)
                 CDE_Col2RGB.Text = CStr(redl5) + "," + CStr(grnl5) + "," + CStr(blul5)
             End If
 
             If CDE_Col3.Checked = True Then
-                CDE_Col3.BackColor = Color.FromArgb(CInt(redl5), CInt(grnl5), CInt(blul5))
+                CDE_Col3.BackColor = Color.FromArgb(redl5, grnl5, blul5)
                 CDE_Col3RGB.Text = CStr(redl5) + "," + CStr(grnl5) + "," + CStr(blul5)
             End If
 
             If CDE_Col4.Checked = True Then
-                CDE_Col4.BackColor = Color.FromArgb(CInt(redl5), CInt(grnl5), CInt(blul5))
+                CDE_Col4.BackColor = Color.FromArgb(redl5, grnl5, blul5)
                 CDE_Col4RGB.Text = CStr(redl5) + "," + CStr(grnl5) + "," + CStr(blul5)
             End If
 
