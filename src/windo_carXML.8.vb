@@ -178,8 +178,8 @@ Partial Public Class windo_carXML
                             Dim splitcarcol() As String = carcolTABL2.Split(vbCrLf)
 
                             ' The entry is rewritten with only the first two values, capped and
-                            ' filled. For example, "5,,9" becomes "5,0,9"? No: "5,,9" becomes
-                            ' "5,0", because the third value is dropped.
+                            ' filled. For example, "5,,9" becomes "5,0", because the third value
+                            ' is dropped.
                             carcolTEXTBOXES(j).Text = carcolor(0) & "," & carcolor(1)
 
                             Dim d1, d2 As String
