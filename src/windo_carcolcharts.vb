@@ -100,7 +100,6 @@ Public Class windo_carcolcharts
             ' Groups(4) is "Custom Carcols", following the order the designer adds the groups in.
             ListView1.Items(j).Group = ListView1.Groups(4)
         Next
-        sr.Close()
     End Sub
 
 

@@ -336,7 +336,6 @@ Partial Public Class windo_carcols1
             ListView1.Items(xx).Group = ListView1.Groups(4)
         Next
 
-        sr.Close()
 
     End Sub
 

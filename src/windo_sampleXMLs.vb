@@ -54,7 +54,6 @@ Public Class windo_sampleXMLs
             Else
                 Beep()
                 MsgBox("Not a ""CAR"" Type XML", MsgBoxStyle.OkOnly)
-                srdr.Close()
                 Exit Sub
             End If
         Next
@@ -704,7 +703,6 @@ Public Class windo_sampleXMLs
             ' select the first option.
             windo_carXML.cb_emergnclite1.Checked = True
         End If
-        srdr.Close()
         ' Runs last so the editor refreshes only after every field above has been filled.
         windo_carXML.updateBTN_Click(Nothing, Nothing)
     End Sub
