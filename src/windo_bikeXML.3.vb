@@ -52,19 +52,19 @@ Partial Public Class windo_bikeXML
         Dim scoltxt As String = EspecialColour2.Text
 
         ' Only an explicit colour updates the preview. Anything other than "primary", "secondary"
-        ' or empty must be "R,G,B" with at least three parts, each converting to an Integer from 0
-        ' to 255. For example "255,128,0" gives R=255, G=128, B=0. Fewer parts or a value out of
-        ' range throws here.
+        ' or empty updates it only when it is "R,G,B" with at least three parts, each a number from
+        ' 0 to 255. For example "255,128,0" gives R=255, G=128, B=0. Fewer parts, letters or a value
+        ' out of range leave the preview as it was.
         If pcoltxt = "primary" Or pcoltxt = "secondary" Or pcoltxt = "" Then
         Else
             colsplit = EspecialColour1.Text.Split(",")
-            pol_colour1.BackColor = Color.FromArgb(colsplit(0), colsplit(1), colsplit(2)) 'R, G, B
+            If colsplit.Length >= 3 AndAlso colsplit.Take(3).All(Function(part) IsNumeric(part) AndAlso part >= 0 AndAlso part <= 255) Then pol_colour1.BackColor = Color.FromArgb(colsplit(0), colsplit(1), colsplit(2)) 'R, G, B
         End If
 
         If scoltxt = "primary" Or scoltxt = "secondary" Or scoltxt = "" Then
         Else
             Dim secondsplit() As String = EspecialColour2.Text.Split(",")
-            pol_colour2.BackColor = Color.FromArgb(secondsplit(0), secondsplit(1), secondsplit(2)) 'R, G, B
+            If secondsplit.Length >= 3 AndAlso secondsplit.Take(3).All(Function(part) IsNumeric(part) AndAlso part >= 0 AndAlso part <= 255) Then pol_colour2.BackColor = Color.FromArgb(secondsplit(0), secondsplit(1), secondsplit(2)) 'R, G, B
         End If
 
         SpecialsOutput()

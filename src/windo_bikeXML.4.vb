@@ -223,13 +223,13 @@ Partial Public Class windo_bikeXML
 
     ''' <summary>
     ''' Preloads the dialog from text of the form "R,G,B", for example "255,128,0". With fewer than
-    ''' three parts, the dialog keeps the last colour it showed, and extra parts are ignored. CInt
-    ''' throws on a non-numeric part, and Color.FromArgb throws on a value outside 0 to 255.
+    ''' three parts, a non-numeric part or a value outside 0 to 255, the dialog keeps the last
+    ''' colour it showed, and extra parts are ignored.
     ''' </summary>
     Private Sub Button_coplightcolour1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_coplight1.Click
         If EspecialColour1.Text <> "" Then
             Dim RGB_Values1() As String = EspecialColour1.Text.Split(","c)
-            If RGB_Values1.Length >= 3 Then
+            If RGB_Values1.Length >= 3 AndAlso RGB_Values1.Take(3).All(Function(part) IsNumeric(part) AndAlso part >= 0 AndAlso part <= 255) Then
                 coplight_coldialog.Color = Color.FromArgb(CInt(RGB_Values1(0)), CInt(RGB_Values1(1)), CInt(RGB_Values1(2)))
             End If
         End If
@@ -251,7 +251,7 @@ Partial Public Class windo_bikeXML
     Private Sub Button_coplightcolour2(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_coplight2.Click
         If EspecialColour2.Text <> "" Then
             Dim RGB_Values1() As String = EspecialColour2.Text.Split(","c)
-            If RGB_Values1.Length >= 3 Then
+            If RGB_Values1.Length >= 3 AndAlso RGB_Values1.Take(3).All(Function(part) IsNumeric(part) AndAlso part >= 0 AndAlso part <= 255) Then
                 coplight_coldialog.Color = Color.FromArgb(CInt(RGB_Values1(0)), CInt(RGB_Values1(1)), CInt(RGB_Values1(2)))
             End If
         End If

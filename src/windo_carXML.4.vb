@@ -44,20 +44,20 @@ Partial Public Class windo_carXML
         specialC1 = EspecialColour1.Text
         specialC2 = EspecialColour2.Text
         ' "primary", "secondary" or an empty field leave the preview panel unchanged. Any other
-        ' text must be "r,g,b" with at least three comma-separated whole numbers from 0 to 255,
-        ' such as "255,128,0". Fewer parts, non-numeric parts or out-of-range values throw here,
-        ' and the XML is then not rebuilt. Parts after the third are ignored.
+        ' text sets the panel only when it is "r,g,b" with at least three comma-separated numbers
+        ' from 0 to 255, such as "255,128,0"; fewer parts, non-numeric parts or out-of-range
+        ' values leave the panel as it was. Parts after the third are ignored.
         If specialC1 = "primary" Or specialC1 = "secondary" Or specialC1 = "" Then
         Else
             Dim arrEC1 As String()
             arrEC1 = EspecialColour1.Text.Split(New [Char]() {","c})
-            pol_colour1.BackColor = Color.FromArgb(arrEC1(0), arrEC1(1), arrEC1(2))
+            If arrEC1.Length >= 3 AndAlso arrEC1.Take(3).All(Function(part) IsNumeric(part) AndAlso part >= 0 AndAlso part <= 255) Then pol_colour1.BackColor = Color.FromArgb(arrEC1(0), arrEC1(1), arrEC1(2))
         End If
         If specialC2 = "primary" Or specialC2 = "secondary" Or specialC2 = "" Then
         Else
             Dim arrEC2 As String()
             arrEC2 = EspecialColour2.Text.Split(New [Char]() {","c})
-            pol_colour2.BackColor = Color.FromArgb(arrEC2(0), arrEC2(1), arrEC2(2))
+            If arrEC2.Length >= 3 AndAlso arrEC2.Take(3).All(Function(part) IsNumeric(part) AndAlso part >= 0 AndAlso part <= 255) Then pol_colour2.BackColor = Color.FromArgb(arrEC2(0), arrEC2(1), arrEC2(2))
         End If
 
         ' Must run before the specials text is appended near the end of this method.

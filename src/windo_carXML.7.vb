@@ -246,13 +246,13 @@ Partial Public Class windo_carXML
 	''' <summary>
 	''' The text holds "R,G,B", for example "255,0,0" for red. With fewer than three parts the
 	''' dialog keeps whatever colour it last held, and that dialog is shared with the second button.
-	''' Parts beyond the third are ignored. A non-numeric part makes CInt throw, and a number
-	''' outside 0 to 255 makes Color.FromArgb throw.
+	''' Parts beyond the third are ignored, and so is text with a non-numeric part or a number
+	''' outside 0 to 255.
 	''' </summary>
 	Private Sub Button_coplightcolour1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_coplight1.Click
 		If EspecialColour1.Text <> "" Then
 			Dim colpart As String() = EspecialColour1.Text.Split(CChar(","))
-			If colpart.Length >= 3 Then
+			If colpart.Length >= 3 AndAlso colpart.Take(3).All(Function(part) IsNumeric(part) AndAlso part >= 0 AndAlso part <= 255) Then
 				coplight_coldialog.Color = Color.FromArgb(CInt(colpart(0)), CInt(colpart(1)), CInt(colpart(2)))
 			End If
 		End If
@@ -268,7 +268,7 @@ Partial Public Class windo_carXML
 	Private Sub Button_coplightcolour2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_coplight2.Click
 		If EspecialColour2.Text <> "" Then
 			Dim colpart As String() = EspecialColour2.Text.Split(CChar(","))
-			If colpart.Length >= 3 Then
+			If colpart.Length >= 3 AndAlso colpart.Take(3).All(Function(part) IsNumeric(part) AndAlso part >= 0 AndAlso part <= 255) Then
 				coplight_coldialog.Color = Color.FromArgb(CInt(colpart(0)), CInt(colpart(1)), CInt(colpart(2)))
 			End If
 		End If

@@ -216,6 +216,13 @@ Public Class BikeEditorTests
                    Bike.btn_coplight2.PerformClick()
                    Bike.UpdateToolStripMenuItem.PerformClick()
                    Assert.Contains("<colourtwo>4,5,6</colourtwo>", Bike.xml_outputTXT.Text)
+                   Bike.EspecialColour1.Text = "255,0"
+                   Bike.EspecialColour2.Text = "a,5,6"
+                   Bike.UpdateToolStripMenuItem.PerformClick()
+                   Assert.Contains("<colourone>255,0</colourone>" & vbCrLf & vbTab & vbTab & vbTab & "<colourtwo>a,5,6</colourtwo>", Bike.xml_outputTXT.Text)
+                   UI.AnswerColour(Bike.coplight_coldialog, Color.FromArgb(7, 8, 9))
+                   Bike.btn_coplight2.PerformClick()
+                   Assert.Equal("7,8,9", Bike.EspecialColour2.Text)
                    Bike.cb_emergnclite2.Checked = True
                    Bike.UpdateToolStripMenuItem.PerformClick()
                    Assert.Contains("<taxilight>", Bike.xml_outputTXT.Text)

@@ -80,6 +80,15 @@ Public Class CarToolTests
                    Assert.Contains("<colourone>200,100,50</colourone>" & vbCrLf & vbTab & vbTab & vbTab & "<colourtwo>0,0,255</colourtwo>", Car.xml_outputTXT.Text)
                    Assert.Contains("<posleft>", Car.xml_outputTXT.Text)
                    Assert.Contains("<posright>", Car.xml_outputTXT.Text)
+                   ' Colours read from a file that are not three numbers from 0 to 255 keep the swatches.
+                   Car.EspecialColour1.Text = "Primary"
+                   Car.EspecialColour2.Text = "255,300,0"
+                   Car.updateBTN.PerformClick()
+                   Assert.Contains("<colourone>Primary</colourone>" & vbCrLf & vbTab & vbTab & vbTab & "<colourtwo>255,300,0</colourtwo>", Car.xml_outputTXT.Text)
+                   Assert.True(SameColour(Color.FromArgb(0, 0, 255), Car.pol_colour2.BackColor))
+                   UI.AnswerColour(Car.coplight_coldialog, Color.FromArgb(0, 0, 254))
+                   Car.btn_coplight2.PerformClick()
+                   Assert.Equal("0,0,254", Car.EspecialColour2.Text)
                    Car.cb_emergnclite4.Checked = True
                    Car.updateBTN.PerformClick()
                    Assert.Contains("<emlightsingle>", Car.xml_outputTXT.Text)
