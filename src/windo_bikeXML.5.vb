@@ -353,7 +353,7 @@ Partial Public Class windo_bikeXML
     End Sub
 
     Private Sub btn_carcolchart_Click(sender As System.Object, e As System.EventArgs) Handles btn_carcolchart.Click
-        windo_carcols1.ShowDialog()
+        If windo_carcols1.Visible Then windo_carcols1.Activate() Else windo_carcols1.ShowDialog()
     End Sub
 
     Private Sub MVLResourcesWebsiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SYVIROResourcesWebsiteToolStripMenuItem.Click

@@ -148,8 +148,9 @@ Partial Public Class windo_carXML
 
     Private Sub SampleXMLsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleXMLsToolStripMenuItem1.Click
         ' ShowDialog cannot be used on a form that is already visible. windo_sampleXMLs is the
-        ' same default instance that SampleXMLsToolStripMenuItem shows modelessly.
-        windo_sampleXMLs.ShowDialog()
+        ' same default instance that SampleXMLsToolStripMenuItem shows modelessly, so an open one is
+        ' brought to the front instead.
+        If windo_sampleXMLs.Visible Then windo_sampleXMLs.Activate() Else windo_sampleXMLs.ShowDialog()
     End Sub
 
     '--------------------MVL RESOURCES--------------------
@@ -215,28 +216,28 @@ Partial Public Class windo_carXML
 
     Private Sub DefaultideLineConversionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DefaultideLineConversionToolStripMenuItem.Click
         ' The same visible-form rule applies to windo_oldgtadataconvert, which the three
-        ' sample-line handlers below open with Show.
-        windo_oldgtadataconvert.ShowDialog()
+        ' sample-line handlers below open with Show, and to the settings, 7z and colour windows.
+        If windo_oldgtadataconvert.Visible Then windo_oldgtadataconvert.Activate() Else windo_oldgtadataconvert.ShowDialog()
     End Sub
 
     Private Sub HandlingLineConvertToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HandlingLineConvertToolStripMenuItem.Click
-        windo_oldgtadataconvert.ShowDialog()
+        If windo_oldgtadataconvert.Visible Then windo_oldgtadataconvert.Activate() Else windo_oldgtadataconvert.ShowDialog()
     End Sub
 
     Private Sub CarcolsLineConversionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CarcolsLineConversionToolStripMenuItem.Click
-        windo_oldgtadataconvert.ShowDialog()
+        If windo_oldgtadataconvert.Visible Then windo_oldgtadataconvert.Activate() Else windo_oldgtadataconvert.ShowDialog()
     End Sub
 
     Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
-        windo_appsettings.ShowDialog()
+        If windo_appsettings.Visible Then windo_appsettings.Activate() Else windo_appsettings.ShowDialog()
     End Sub
 
     Private Sub SevenZBuilderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SevenZBuilderToolStripMenuItem.Click
-        windo_7zBuilder.ShowDialog()
+        If windo_7zBuilder.Visible Then windo_7zBuilder.Activate() Else windo_7zBuilder.ShowDialog()
     End Sub
 
     Private Sub btn_carcolchart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_carcolchart.Click
-        windo_carcols1.ShowDialog()
+        If windo_carcols1.Visible Then windo_carcols1.Activate() Else windo_carcols1.ShowDialog()
     End Sub
 
     Private Sub OToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OToolStripMenuItem.Click
@@ -294,7 +295,7 @@ Partial Public Class windo_carXML
         ' The preview is brought up to date first, because the ticked box puts it into the archive.
         updateBTN.PerformClick()
         windo_7zBuilder.cb_usexmldata.Checked = True
-        windo_7zBuilder.ShowDialog()
+        If windo_7zBuilder.Visible Then windo_7zBuilder.Activate() Else windo_7zBuilder.ShowDialog()
     End Sub
 
     Private Sub XMLbuilderMainToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XMLbuilderMainToolStripMenuItem.Click

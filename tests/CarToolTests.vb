@@ -163,6 +163,36 @@ Public Class CarToolTests
     End Sub
 
     <Fact>
+    Sub ItemsBringForwardAWindowTheDebugMenuOpened()
+        UI.Run(Sub()
+                   Dim Main = StartTests.MainWindow()
+                   Main.typeCAR_btn.PerformClick()
+                   Car.SampleXMLsToolStripMenuItem.PerformClick()
+                   Car.SampleXMLsToolStripMenuItem1.PerformClick()
+                   Assert.True(MyProject.Forms.windo_sampleXMLs.Visible)
+                   MyProject.Forms.windo_sampleXMLs.Close()
+                   Car.OToolStripMenuItem.PerformClick()
+                   Car.DefaultideLineConversionToolStripMenuItem.PerformClick()
+                   Car.HandlingLineConvertToolStripMenuItem.PerformClick()
+                   Car.CarcolsLineConversionToolStripMenuItem.PerformClick()
+                   Assert.StartsWith("130,", MyProject.Forms.windo_oldgtadataconvert.txt_defaultide.Text)
+                   MyProject.Forms.windo_oldgtadataconvert.Close()
+                   Car.ZVehicleBuilderToolStripMenuItem.PerformClick()
+                   Car.SevenZBuilderToolStripMenuItem.PerformClick()
+                   Car.SaveAs7zToolStripMenuItem.PerformClick()
+                   Assert.True(MyProject.Forms.windo_7zBuilder.cb_usexmldata.Checked)
+                   MyProject.Forms.windo_7zBuilder.Close()
+                   Car.CarcolsV2HToolStripMenuItem.PerformClick()
+                   StartTests.OnTab(Car.btn_carcolchart).PerformClick()
+                   Main.typeBIKE_btn.PerformClick()
+                   StartTests.OnTab(MyProject.Forms.windo_bikeXML.btn_carcolchart).PerformClick()
+                   Assert.True(MyProject.Forms.windo_carcols1.Visible)
+                   MyProject.Forms.windo_carcols1.Close()
+                   Main.typeCAR_btn.PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub DebugMenuItemsOpenTheirWindows()
         UI.Run(Sub()
                    Dim Main = StartTests.MainWindow()
